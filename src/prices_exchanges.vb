@@ -1,0 +1,173 @@
+Option Compare Text
+Imports System.IO
+Imports System.Net
+
+Public Class prices_exchanges
+    Private Sub prices_exchanges_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        updatex()
+        ' Lets the form paint the first results before the timer starts.
+        Application.DoEvents()
+        ' 10000 ms is a refresh every ten seconds.
+        Timer1.Interval = 10000
+        Timer1.Start()
+
+
+    End Sub
+
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Fetches all tickers for the coin and writes each known exchange's BTC pair into its row of
+    ''' labels. This runs on the UI thread, so the form stalls until the request returns.
+    ''' </summary>
+    Sub updatex()
+
+
+        Dim request As HttpWebRequest
+
+        Dim response As HttpWebResponse = Nothing
+        request = DirectCast(WebRequest.Create("https://api.coingecko.com/api/v3/coins/electroneum/tickers"), HttpWebRequest)
+        ' A network or HTTP error throws here, out of Load or Tick.
+        response = DirectCast(request.GetResponse(), HttpWebResponse)
+        Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
+        Dim rawresp As String
+        rawresp = reader.ReadToEnd()
+        Dim split() As String
+        ' Each "identifier" piece pairs with its neighbours: the ticker's "target" is read from
+        ' the piece before, and its exchange name from the piece after. If the text has no
+        ' "identifier", the loop never runs and no label changes.
+        split = Strings.Split(rawresp, "identifier")
+        For i = 1 To split.Length - 1
+            Dim split2
+            split2 = Strings.Split(split(i - 1), "target")
+            Dim value
+            value = Strings.Split(split2(1), ",")
+            Dim market
+            ' Strips JSON quotes, braces, colons and spaces so the bare target remains. Only
+            ' BTC-quoted tickers are shown.
+            market = value(0).Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+            If market = "BTC" Then
+
+                Dim value2
+                value2 = Strings.Split(split(i), ",")
+                Dim exchange
+                exchange = value2(0).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                Dim split3
+                ' Fields are picked by comma position (3 btc, 4 eth, 5 usd, 7 volume), so the
+                ' response must keep this field order. A shift or a missing field makes these
+                ' indexes read the wrong value or go out of range.
+                split3 = Strings.Split(value2(3), "btc")
+                Dim satprice
+                satprice = split3(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                Dim split4
+                split4 = Strings.Split(value2(4), "eth")
+                Dim ethprice
+                ethprice = split4(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                Dim split5
+                split5 = Strings.Split(value2(5), "usd")
+                Dim usdprice
+                usdprice = split5(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                Dim split6
+                split6 = Strings.Split(value2(7), "volume")
+                Dim split7
+                split7 = Strings.Split(split6(1), "btc")
+                Dim volume
+                volume = split7(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+
+                ' Exchanges not listed are ignored, and their labels keep their last value. The
+                ' "quoine" entries fill the liquid labels.
+                Select Case exchange.ToLower
+                    Case "kucoin"
+                        kucoineths.Text = FormatNumber(ethprice, 7)
+                        kucoinsats.Text = FormatNumber(satprice, 8)
+                        kucoinusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        kucoinvol.Text = FormatNumber(volume, 4)
+                    Case "cryptopia"
+                        cryptopiaeths.Text = FormatNumber(ethprice, 7)
+                        cryptopiasats.Text = FormatNumber(satprice, 8)
+                        cryptopiausdt.Text = "$" & FormatNumber(usdprice, 4)
+                        cryptopiavol.Text = FormatNumber(volume, 4)
+                    Case "coinbene"
+                        coinbeneeths.Text = FormatNumber(ethprice, 7)
+                        coinbenesats.Text = FormatNumber(satprice, 8)
+                        coinbeneusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        coinbenevol.Text = FormatNumber(volume, 4)
+                    Case "hitbtc"
+                        hitbtceths.Text = FormatNumber(ethprice, 7)
+                        hitbtcsats.Text = FormatNumber(satprice, 8)
+                        hitbtcusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        hitbtcvol.Text = FormatNumber(volume, 4)
+                    Case "huobi"
+                        huobieths.Text = FormatNumber(ethprice, 7)
+                        hubisats.Text = FormatNumber(satprice, 8)
+                        huobiusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        huobivol.Text = FormatNumber(volume, 4)
+                    Case "sistemkoin"
+                        siseths.Text = FormatNumber(ethprice, 7)
+                        sissats.Text = FormatNumber(satprice, 8)
+                        sisusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        sisvol.Text = FormatNumber(volume, 4)
+                    Case "trade_ogre"
+                        ogreeths.Text = FormatNumber(ethprice, 7)
+                        ogresats.Text = FormatNumber(satprice, 8)
+                        ogreusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        ogrevol.Text = FormatNumber(volume, 4)
+                    Case "quoine"
+                        liquideths.Text = FormatNumber(ethprice, 7)
+                        liquidsats.Text = FormatNumber(satprice, 8)
+                        liquidusdt.Text = "$" & FormatNumber(usdprice, 4)
+                        liquidvol.Text = FormatNumber(volume, 4)
+                    Case Else
+                End Select
+            End If
+        Next i
+
+    End Sub
+
+    Private Sub prices_exchanges_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Stops further ticks once the form has closed.
+        Timer1.Stop()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        updatex()
+    End Sub
+
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        Process.Start("http://www.coinbene.com")
+    End Sub
+
+    Private Sub PictureBox3_Click_1(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        Process.Start("http://www.cryptopia.co.nz")
+    End Sub
+
+    Private Sub PictureBox5_Click_1(sender As Object, e As EventArgs) Handles PictureBox5.Click
+        Process.Start("http://www.hitbtc.com")
+    End Sub
+
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
+        Process.Start("http://www.huobi.com")
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        Process.Start("http://www.kucoin.com")
+    End Sub
+
+    Private Sub PictureBox13_Click(sender As Object, e As EventArgs) Handles PictureBox13.Click
+        Process.Start("http://www.liquid.com")
+    End Sub
+
+    Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles PictureBox11.Click
+        Process.Start("http://www.sistemkoin.com")
+    End Sub
+
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        Process.Start("http://www.tradeogre.com")
+    End Sub
+End Class
