@@ -8,7 +8,6 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
-            Me.UseCompatibleTextRendering = False
         End Sub
 
         Protected Overrides Sub OnCreateMainForm()
