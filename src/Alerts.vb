@@ -303,7 +303,7 @@ Public Class Alerts
             Dim request As System.Net.HttpWebRequest
             Dim response As System.Net.HttpWebResponse = Nothing
             ' The ticker is fetched again for every alert row on every tick.
-            request = System.Net.WebRequest.Create("https://api.coingecko.com/api/v3/coins/electroneum/tickers")
+            request = System.Net.WebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/tickers")
             response = request.GetResponse()
             Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
             Dim responsetext As String = sr.ReadToEnd()

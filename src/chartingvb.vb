@@ -158,7 +158,7 @@ Public Class chartingvb
                 ' Each pass sends its own request for the whole period and keeps one sample from
                 ' it, so a period of N points makes N requests on the UI thread.
                 Dim httpResponse As Net.HttpWebResponse = Nothing
-                Dim httpRequest As Net.HttpWebRequest = Net.HttpWebRequest.Create("https://api.coingecko.com/api/v3/coins/electroneum/market_chart?vs_currency=" & currency & "&days=" & days)
+                Dim httpRequest As Net.HttpWebRequest = Net.HttpWebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/market_chart?vs_currency=" & currency & "&days=" & days)
                 httpResponse = httpRequest.GetResponse
                 Dim streamReader As New IO.StreamReader(httpResponse.GetResponseStream)
                 Dim WholeFile As String = streamReader.ReadToEnd

@@ -32,7 +32,7 @@ Public Class prices_exchanges
         Dim request As HttpWebRequest
 
         Dim response As HttpWebResponse = Nothing
-        request = DirectCast(WebRequest.Create("https://api.coingecko.com/api/v3/coins/electroneum/tickers"), HttpWebRequest)
+        request = DirectCast(WebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/tickers"), HttpWebRequest)
         ' A network or HTTP error throws here, out of Load or Tick.
         response = DirectCast(request.GetResponse(), HttpWebResponse)
         Dim reader As StreamReader = New StreamReader(response.GetResponseStream())

@@ -133,7 +133,7 @@ Public Class registration
         Dim data_2 = JsonConvert.SerializeObject(a)
         data = Hashmac(data_2)
 
-        Dim Request As HttpWebRequest = HttpWebRequest.Create("https://poll.electroneum.com/vendor/check-payment")
+        Dim Request As HttpWebRequest = HttpWebRequest.Create(My.Settings.PaymentCheckApi & "/vendor/check-payment")
         Request.Method = "POST"
         Request.ContentType = "application/json"
 

@@ -245,7 +245,7 @@ Public Class trade_history
         ' This falls back to "USD" when the registry value is absent.
         Dim LocalCurrency = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "LocalCurrency", "USD")
 
-        request = Net.WebRequest.Create("https://api.coinmarketcap.com/v2/ticker/2137/?convert=" & LocalCurrency & "")
+        request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=" & LocalCurrency & "")
         response = request.GetResponse()
         reader = New IO.StreamReader(response.GetResponseStream)
         Dim readerx = reader.ReadToEnd
@@ -260,7 +260,7 @@ Public Class trade_history
         ' currency carry less precision.
         ETNtoLocalexchangerate = Math.Round(valuex, 2, MidpointRounding.AwayFromZero)
 
-        request = Net.WebRequest.Create("https://api.coinmarketcap.com/v2/ticker/2137/?convert=USD")
+        request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=USD")
         response = request.GetResponse()
         reader = New IO.StreamReader(response.GetResponseStream)
         readerx = reader.ReadToEnd

@@ -338,7 +338,7 @@ Public Class trade_transaction
 
         Dim httpreq As System.Net.HttpWebRequest
         Dim httpresp As System.Net.HttpWebResponse = Nothing
-        httpreq = System.Net.HttpWebRequest.Create("https://api.coinmarketcap.com/v2/ticker/" & coinexcode & "/?convert=" & localcurrencyx & "")
+        httpreq = System.Net.HttpWebRequest.Create(My.Settings.PriceTickerApi & "/ticker/" & coinexcode & "/?convert=" & localcurrencyx & "")
         ' A failed request throws here and nothing below runs, so both rate boxes keep their
         ' previous text.
         httpresp = httpreq.GetResponse()
@@ -364,7 +364,7 @@ Public Class trade_transaction
 
         '----- 
 
-        httpreq = System.Net.HttpWebRequest.Create("https://api.coinmarketcap.com/v2/ticker/" & coinexcode & "/?convert=USD")
+        httpreq = System.Net.HttpWebRequest.Create(My.Settings.PriceTickerApi & "/ticker/" & coinexcode & "/?convert=USD")
         httpresp = httpreq.GetResponse()
         httpreadr = New System.IO.StreamReader(httpresp.GetResponseStream())
         datastreamxxx1 = httpreadr.ReadToEnd()

@@ -38,6 +38,33 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api.coingecko.com/api/v3")>  _
+        Public ReadOnly Property CoinPriceApi() As String
+            Get
+                Return CType(Me("CoinPriceApi"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api.coinmarketcap.com/v2")>  _
+        Public ReadOnly Property PriceTickerApi() As String
+            Get
+                Return CType(Me("PriceTickerApi"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://poll.electroneum.com")>  _
+        Public ReadOnly Property PaymentCheckApi() As String
+            Get
+                Return CType(Me("PaymentCheckApi"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
