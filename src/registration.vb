@@ -40,7 +40,7 @@ Public Class registration
     End Class
 
     Private Sub registration_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        If frommain And Not paymentmade Then
+        If frommain And Not paymentok Then
             Dim returnvalue
             returnvalue = MsgBox("Warning: Registration is required to continue using Sparks" &
             vbNewLine & vbNewLine & "Shutting Down.", MsgBoxStyle.OkCancel, "Registration Cancelled")
