@@ -15,7 +15,7 @@ Public Class localcurrency
     End Sub
 
     Private Sub cancelbutton_Click(sender As Object, e As EventArgs) Handles cancelbuttonx.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub acceptbutton_Click(sender As Object, e As EventArgs) Handles acceptbuttonx.Click
@@ -25,7 +25,7 @@ Public Class localcurrency
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks",
                                       "LocalCurrency", selectedcurrencyx)
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

@@ -10,7 +10,7 @@ Public Class trade_transaction
     Public txtype As String
     Private localcurrencyx As String
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -201,8 +201,8 @@ Public Class trade_transaction
             Application.DoEvents()
 
             SQLconnectback.Close()
-            ' Disposing closes the form once the row is written; Button2 closes it without saving.
-            Me.Dispose()
+            ' Closing ends the dialog once the row is written; Button2 closes it without saving.
+            Me.Close()
         End If
     End Sub
 
