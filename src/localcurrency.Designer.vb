@@ -42,7 +42,7 @@ Partial Class localcurrency
         'currencybox
         '
         Me.currencybox.FormattingEnabled = True
-        Me.currencybox.Items.AddRange(New Object() {"ARS", "AUD", "BDT", "BRL", "CAD", "CDF", "CHF", "CLP", "CNY", "COP", "DKK", "EGP", "EUR", "GBP", "GHS", "HKD", "HUF", "IDR", "INR", "JPY", "KRW", "MXN", "MYR", "NGN ", "NOK", "NZD", "PHP", "PLN", "RON", "RUB", "SEK", "SGD", "THB", "TWD", "UAH", "USD", "VES", "VND", "ZAR"})
+        Me.currencybox.Items.AddRange(New Object() {"ARS", "AUD", "BDT", "BRL", "CAD", "CDF", "CHF", "CLP", "CNY", "COP", "DKK", "EGP", "EUR", "GBP", "GHS", "HKD", "HUF", "IDR", "INR", "JPY", "KRW", "MXN", "MYR", "NGN", "NOK", "NZD", "PHP", "PLN", "RON", "RUB", "SEK", "SGD", "THB", "TWD", "UAH", "USD", "VES", "VND", "ZAR"})
         Me.currencybox.Location = New System.Drawing.Point(51, 36)
         Me.currencybox.Name = "currencybox"
         Me.currencybox.Size = New System.Drawing.Size(164, 21)
