@@ -162,9 +162,9 @@ Public Class trade_history
             historytable.Controls.Add(col8, 6, i)
             i = i + 1
 
-            ' A row counts as a deposit when its stored USD value is positive or its type contains
-            ' "buy". Every other row, including a zero value, counts as a withdrawal.
-            If Decimal.Parse(usdvalue) > 0.0 Or type.ToLower.Contains("buy") Then
+            ' A row counts as a deposit when its stored USD value is positive, unless it is a sale, or
+            ' its type contains "buy". Every other row, including a zero value, counts as a withdrawal.
+            If (Decimal.Parse(usdvalue) > 0.0 And Not type.ToLower.Contains("sell")) Or type.ToLower.Contains("buy") Then
                 totaletndeposited = totaletndeposited + Decimal.Parse(etnamount)
                 totaletninbank = totaletninbank + Decimal.Parse(etnamount)
             Else
