@@ -1,0 +1,115 @@
+Imports Sparks
+
+Public Class TradeTests
+    Inherits ProgramTest
+
+    Private Shared Function Items(box As ComboBox) As String()
+        Return box.Items.Cast(Of Object)().Select(Function(item) item.ToString()).ToArray()
+    End Function
+
+    Private Shared Function Entry(txtype As String) As trade_transaction
+        Dim screen As New trade_transaction With {.txtype = txtype}
+        screen.Show()
+        Return screen
+    End Function
+
+    ''' <summary>Saves a trade through the entry screen that Deposit or Withdraw opens, as a user fills it in.</summary>
+    Private Shared Sub Save(button As Button, type As String, amount As String, price As String, tofrom As String)
+        Dim fill = Sub(screen As trade_transaction)
+                       screen.typebox.SelectedItem = type
+                       screen.amountbox.Text = amount
+                       screen.pricebox.Text = price
+                       If tofrom IsNot Nothing Then screen.tofrombox.Text = tofrom
+                       screen.Button1.PerformClick()
+                   End Sub
+        Using answers As New Dialogs(fill)
+            button.PerformClick()
+        End Using
+    End Sub
+
+    Private Shared Function Cell(history As trade_history, column As Integer, row As Integer) As String
+        Return history.historytable.GetControlFromPosition(column, row).Text
+    End Function
+
+    <Fact>
+    Public Sub DepositAndWithdrawalShowTheirOwnLists()
+        Dim deposit = Entry("Deposit")
+        Assert.Equal("Deposit Electroneum", deposit.titlebar.Text)
+        Assert.Equal({"Exchange: Buy", "Donate In", "Transfer In", "Mined", "Vendor Sale"}, Items(deposit.typebox))
+        Assert.Equal({"Donate In", "Buy: Sats", "Buy: Eths", "Buy: USD", "Transfer In: Free"}, Items(deposit.methodbox))
+        Dim withdrawal = Entry("Withdraw")
+        Assert.Equal("Withdraw Electroneum", withdrawal.titlebar.Text)
+        Assert.Equal({"Donate Out", "Exchange: Sell", "Transfer Out", "Purchase Made"}, Items(withdrawal.typebox))
+        Assert.Equal({"Donate Out", "Sell: Sats", "Sell: Eths", "Sell: USD", "Transfer Out: Free"}, Items(withdrawal.methodbox))
+    End Sub
+
+    <Fact>
+    Public Sub ChosenTypeFetchesTheRatesOfTheMethodsCoinAndWorksOutTheValues()
+        Dim screen = Entry("Deposit")
+        screen.typebox.SelectedItem = "Exchange: Buy"
+        Assert.Equal({"Buy: sats", "Buy: eths", "Buy: USD", "Buy: local"}, Items(screen.methodbox))
+        Assert.Equal("USD - BTC exchange rate at time of purchase:", screen.USDratetext.Text)
+        Assert.Equal(8000D, Decimal.Parse(screen.usdratebox.Text))
+        screen.amountbox.Text = "1000"
+        screen.pricebox.Text = "150"
+        ' 1000 ETN at 150 sats is 0.0015 BTC, paid at 8000 USD a BTC.
+        Assert.Equal("$-12.0000", screen.usdvalueboxX.Text)
+        screen.methodbox.SelectedItem = "Buy: eths"
+        Assert.Equal("USD - ETH exchange rate at time of purchase:", screen.USDratetext.Text)
+        Assert.Equal(400D, Decimal.Parse(screen.usdratebox.Text))
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAnAmountOfZero()
+        Dim history As New trade_history
+        history.Show()
+        Dim screen = Entry("Deposit")
+        screen.typebox.SelectedItem = "Mined"
+        Using answers As New Dialogs("OK")
+            screen.Button1.PerformClick()
+            Assert.Equal("Error: ETN Amount must be > 0", answers.Prompts.Single())
+        End Using
+        Assert.False(screen.IsDisposed)
+        history.updatetable()
+        Assert.Equal(0, history.historytable.Controls.Count)
+    End Sub
+
+    <Fact>
+    Public Sub SavedTradesAreListedWithTheirTotalsAndProfit()
+        Dim history As New trade_history
+        history.Show()
+        Save(history.depositbutton, "Exchange: Buy", "1000", "150", "KuCoin")
+        Save(history.withdrawbutton, "Exchange: Sell", "400", "160", "HitBTC")
+        Assert.Equal({"Exchange: Buy", "1000", "8000.0", "BTC", "KuCoin", "$-12.0000"},
+                     {2, 3, 4, 5, 6, 8}.Select(Function(column) Cell(history, column, 0)))
+        Assert.Equal({"Exchange: Sell", "400", "$5.1200"}, {2, 3, 8}.Select(Function(column) Cell(history, column, 1)))
+        Assert.Equal("1000", history.total_etnadded.Text)
+        Assert.Equal("400", history.total_etnwithdrawn.Text)
+        Assert.Equal("600", history.total_etninwallet.Text)
+        Assert.Equal("$-12.00", history.total_buyingetnusd.Text)
+        Assert.Equal("$5.12", history.total_sellingetnusd.Text)
+        ' 600 ETN at 0.0123 USD is worth 7.38, against 6.88 spent: a profit of 0.50, 7.27%.
+        Assert.Equal("$7.38", history.total_etnvalueusd.Text)
+        Assert.Equal("$0.50", history.total_profitusd.Text)
+        Assert.Equal("7.27%", history.total_profitpercent.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RowsSortByAColumnEitherWayAndDelete()
+        Dim history As New trade_history
+        history.Show()
+        For Each amount In {"9", "10", "8"}
+            Save(history.depositbutton, "Mined", amount, "0", Nothing)
+        Next
+        history.ComboBox1.SelectedItem = "AMOUNT (ETN)"
+        ' The amounts are stored as text, so "10" sorts first.
+        Assert.Equal({"10", "8", "9"}, Enumerable.Range(0, 3).Select(Function(row) Cell(history, 3, row)))
+        history.ComboBox2.SelectedItem = "Descending"
+        Assert.Equal({"9", "8", "10"}, Enumerable.Range(0, 3).Select(Function(row) Cell(history, 3, row)))
+        CType(history.historytable.GetControlFromPosition(0, 1), Button).PerformClick()
+        Assert.Equal({"9", "10"}, Enumerable.Range(0, 2).Select(Function(row) Cell(history, 3, row)))
+        Assert.Null(history.historytable.GetControlFromPosition(0, 2))
+        Assert.Equal("19", history.total_etnadded.Text)
+    End Sub
+
+End Class
