@@ -14,12 +14,10 @@ Public Class AlertsTests
         screen.addalertbox.PerformClick()
     End Sub
 
-    Private Shared Function Rows(screen As Alerts) As List(Of String)
-        Dim list As New List(Of String)
-        For row = 0 To screen.TableLayoutPanel1.RowCount - 1
-            list.Add(String.Join(" ", Enumerable.Range(1, 5).Select(Function(column) screen.TableLayoutPanel1.GetControlFromPosition(column, row).Text)))
-        Next
-        Return list
+    Private Shared Function Rows(screen As Alerts) As IEnumerable(Of String)
+        Dim grid = screen.TableLayoutPanel1
+        Return Enumerable.Range(0, grid.RowCount).Select(
+            Function(row) String.Join(" ", Enumerable.Range(1, 5).Select(Function(column) grid.GetControlFromPosition(column, row).Text))).ToList()
     End Function
 
     <Fact>

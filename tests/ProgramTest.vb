@@ -85,7 +85,8 @@ End Class
 ''' Answers, in order, the modal boxes that the program opens, from a timer that ticks inside their
 ''' modal loops. A text answer is typed into an input box, or names the button to press in a message
 ''' box; a delegate answer is called with a modal form of the program's own. A box met with no answer
-''' left is closed. Prompts holds the text of every message and input box met.
+''' left is closed, and so is every modal form a minute on, so that a broken job fails instead of
+''' waiting. Prompts holds the text of every message and input box met.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
@@ -94,6 +95,7 @@ Public Class Dialogs
     Private ReadOnly answered As New HashSet(Of Form)
     Public ReadOnly Property Prompts As New List(Of String)
     Private WithEvents Clock As New Timer With {.Interval = 50}
+    Private ReadOnly running As Stopwatch = Stopwatch.StartNew()
 
     Public Sub New(ParamArray answers As Object())
         Me.answers = New Queue(Of Object)(answers)
@@ -101,6 +103,11 @@ Public Class Dialogs
     End Sub
 
     Private Sub Answer() Handles Clock.Tick
+        If running.Elapsed.TotalMinutes > 1 Then
+            Dim late = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+            late?.BeginInvoke(New MethodInvoker(AddressOf late.Close))
+            Return
+        End If
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
         If box Is Nothing Then Return
         answered.Add(box)
