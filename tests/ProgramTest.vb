@@ -74,11 +74,6 @@ Public MustInherit Class ProgramTest
             Threading.Thread.Sleep(10)
         End While
     End Sub
-
-    ''' <summary>Reads a field that the form keeps to itself.</summary>
-    Protected Shared Function Field(owner As Object, name As String) As Object
-        Return owner.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(owner)
-    End Function
 End Class
 
 ''' <summary>
