@@ -16,6 +16,8 @@ Public Class StandInService
     Public Const VendorSecret As String = "YOUR_ETN_SECRET_KEY"
 
     Private ReadOnly data As JObject
+    ''' <summary>The price history, oldest first: days ago and USD price.</summary>
+    Private ReadOnly points As List(Of (Days As Double, Usd As Decimal))
     Private ReadOnly listener As New HttpListener
     Private ReadOnly paid As New HashSet(Of String)
 
@@ -23,6 +25,8 @@ Public Class StandInService
 
     Public Sub New(dataFile As String)
         data = JObject.Parse(IO.File.ReadAllText(dataFile))
+        points = data("history").Select(Function(p) (Days:=p(0).Value(Of Double)(), Usd:=p(1).Value(Of Decimal)())).
+                 OrderByDescending(Function(p) p.Days).ToList()
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         BaseAddress = "http://127.0.0.1:" & CType(probe.LocalEndpoint, IPEndPoint).Port
@@ -122,8 +126,6 @@ Public Class StandInService
 
     ''' <summary>The USD price the given number of days ago, interpolated in the history.</summary>
     Private Function HistoryPrice(daysAgo As Double) As Decimal
-        Dim points = data("history").Select(Function(p) (Days:=p(0).Value(Of Double)(), Usd:=p(1).Value(Of Decimal)())).
-                     OrderByDescending(Function(p) p.Days).ToList()
         If daysAgo >= points(0).Days Then Return points(0).Usd
         For i = 1 To points.Count - 1
             If daysAgo >= points(i).Days Then
