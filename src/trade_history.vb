@@ -158,8 +158,8 @@ Public Class trade_history
             historytable.Controls.Add(col9, 5, i)
             historytable.Controls.Add(col5, 8, i)
             historytable.Controls.Add(col6, 9, i)
-            historytable.Controls.Add(col7, 7, i)
-            historytable.Controls.Add(col8, 6, i)
+            historytable.Controls.Add(col7, 6, i)
+            historytable.Controls.Add(col8, 7, i)
             i = i + 1
 
             ' A row counts as a deposit when its stored USD value is positive, unless it is a sale, or

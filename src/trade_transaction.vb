@@ -181,9 +181,9 @@ Public Class trade_transaction
 
             '--- END EXCHANGE RATE CODE ---
 
-            If txtype.ToLower = "from:" Then
-                ' When txtype is "from:" (case-insensitive), the counterpart goes into FROMX and
-                ' TOX is blank. Any other txtype puts it into TOX and leaves FROMX blank.
+            If tofrombox_label.ToLower = "from:" Then
+                ' A deposit (label "From:") puts the counterpart into FROMX and leaves TOX blank; a
+                ' withdrawal (label "To:") puts it into TOX and leaves FROMX blank.
                 SQLcommandback.CommandText = "INSERT INTO HISTORY (DATE, TYPE, ETNAMOUNT, EXCHANGERATE, USDTVALUE, LOCALVALUE, FROMX, TOX, PURCHASEWITH) VALUES (@date,@type,@amount,@rate,@usdvalue,@localvalue,@tofrom,'',@purchasewith)"
             Else
                 SQLcommandback.CommandText = "INSERT INTO HISTORY (DATE, TYPE, ETNAMOUNT, EXCHANGERATE, USDTVALUE, LOCALVALUE, TOX, FROMX, PURCHASEWITH) VALUES (@date,@type,@amount,@rate,@usdvalue,@localvalue,@tofrom,'',@purchasewith);"

@@ -82,7 +82,8 @@ Public Class TradeTests
         Save(history.withdrawbutton, "Exchange: Sell", "400", "160", "HitBTC")
         Assert.Equal({"Exchange: Buy", "1000", "8000.0", "BTC", "KuCoin", "$-12.0000"},
                      {2, 3, 4, 5, 6, 8}.Select(Function(column) Cell(history, column, 0)))
-        Assert.Equal({"Exchange: Sell", "400", "$5.1200"}, {2, 3, 8}.Select(Function(column) Cell(history, column, 1)))
+        ' The deposit's counterpart stands under "From" (column 6), the withdrawal's under "To" (column 7).
+        Assert.Equal({"Exchange: Sell", "400", "", "HitBTC", "$5.1200"}, {2, 3, 6, 7, 8}.Select(Function(column) Cell(history, column, 1)))
         Assert.Equal("1000", history.total_etnadded.Text)
         Assert.Equal("400", history.total_etnwithdrawn.Text)
         Assert.Equal("600", history.total_etninwallet.Text)
