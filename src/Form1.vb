@@ -7,9 +7,10 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' registration_FormClosed ends the program unless the payment was confirmed.
         If Not CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "IsRegistered", False)) Then
-            Dim payment As New registration
-            payment.frommain = True
-            payment.ShowDialog()
+            Using payment As New registration
+                payment.frommain = True
+                payment.ShowDialog()
+            End Using
         End If
     End Sub
 

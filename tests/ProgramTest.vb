@@ -87,7 +87,8 @@ Public Class Dialogs
     Implements IDisposable
 
     Private ReadOnly answers As Queue(Of Object)
-    Private ReadOnly answered As New HashSet(Of Form)
+    ' Held weakly, so that the collector can finalize the boxes once they are closed.
+    Private ReadOnly answered As New Runtime.CompilerServices.ConditionalWeakTable(Of Form, Object)
     Public ReadOnly Property Prompts As New List(Of String)
     Private WithEvents Clock As New Timer With {.Interval = 50}
     Private ReadOnly running As Stopwatch = Stopwatch.StartNew()
@@ -103,9 +104,9 @@ Public Class Dialogs
             late?.BeginInvoke(New MethodInvoker(AddressOf late.Close))
             Return
         End If
-        Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
+        Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.TryGetValue(f, Nothing))
         If box Is Nothing Then Return
-        answered.Add(box)
+        answered.Add(box, Nothing)
         Dim reply = If(answers.Count > 0, answers.Dequeue(), Nothing)
         If box.GetType().Assembly Is GetType(Global.Sparks.Form1).Assembly Then
             ' Called from the form's own loop, so that a box that it opens meets the next tick.

@@ -23,14 +23,28 @@ Public Class StartTests
     <Fact>
     Public Sub ConfirmedPaymentRegistersAndLeavesTheProgramRunning()
         SetValue("IsRegistered", Nothing)
-        Using answers As New Dialogs(Sub(payment) Service.MarkPaid(CType(payment, registration).saleidbox.Text), "OK")
+        Dim disposed, stillOpen As Boolean
+        Using answers As New Dialogs(Sub(payment As registration)
+                                         AddHandler payment.Disposed, Sub() disposed = True
+                                         Service.MarkPaid(payment.saleidbox.Text)
+                                     End Sub, "OK")
+            ' Run in a message loop, as My.Application runs Form1, so that the message box is owned
+            ' by the registration dialog. A dialog left for the collector to dispose fails off the
+            ' UI thread and ends the program.
             Dim main As New Form1
-            main.Show()
-            Pump(300)
+            AddHandler main.Shown, Sub()
+                                       GC.Collect()
+                                       GC.WaitForPendingFinalizers()
+                                       Pump(300)
+                                       stillOpen = main.Visible
+                                       main.Close()
+                                   End Sub
+            Application.Run(main)
             Assert.StartsWith("Success: Payment Confirmed.", answers.Prompts.Single())
-            Assert.Equal("True", GetValue("IsRegistered"))
-            Assert.True(main.Visible)
         End Using
+        Assert.Equal("True", GetValue("IsRegistered"))
+        Assert.True(disposed)
+        Assert.True(stillOpen)
     End Sub
 
     <Fact>

@@ -93,6 +93,11 @@ Public Class TradeTests
         Assert.Equal("$7.38", history.total_etnvalueusd.Text)
         Assert.Equal("$0.50", history.total_profitusd.Text)
         Assert.Equal("7.27%", history.total_profitpercent.Text)
+        ' The entry dialogs, once collected, leave the program running.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Pump(300)
+        Assert.True(history.Visible)
     End Sub
 
     <Fact>
