@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Sparks
 
 Public Class PricesTests
@@ -17,5 +18,14 @@ Public Class PricesTests
                     screen.sissats, screen.ogresats, screen.liquidsats}
         Assert.Equal({"0.00000156", "0.00000153", "0.00000155", "0.00000152", "0.00000157", "0.00000151", "0.00000158"},
                      sats.Select(Function(label) label.Text))
+    End Sub
+
+    <Fact>
+    Public Sub LogoClickOpensTheExchangesSite()
+        Dim screen As New prices_exchanges
+        screen.Show()
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen.PictureBox9, {EventArgs.Empty})
+        Assert.Equal("http://www.kucoin.com", Opened())
+        Assert.True(screen.Visible)
     End Sub
 End Class

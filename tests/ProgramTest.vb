@@ -66,6 +66,16 @@ Public MustInherit Class ProgramTest
         Return Registry.GetValue(SparksKey, name, Nothing)
     End Function
 
+    ''' <summary>What the program handed to the stand-in opener (stubs/xdg-open), once its log is written.</summary>
+    Protected Function Opened() As String
+        Dim log = Path.Combine(Folder, "xdg-open.log")
+        Dim clock = Stopwatch.StartNew()
+        While Not File.Exists(log) AndAlso clock.ElapsedMilliseconds < 10000
+            Pump(50)
+        End While
+        Return File.ReadAllText(log).Trim()
+    End Function
+
     ''' <summary>Lets the forms handle their messages and timers for a while.</summary>
     Protected Shared Sub Pump(milliseconds As Integer)
         Dim clock = Stopwatch.StartNew()

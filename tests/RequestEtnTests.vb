@@ -59,4 +59,17 @@ Public Class RequestEtnTests
             Assert.Equal({"Amount Requested:", "Amount Requested:", "Enter ETN wallet address."}, answers.Prompts)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SaveToFileOpensTheSavedPicture()
+        SetValue("ETNWallet", "etn-test-wallet")
+        Using answers As New Dialogs("25.5")
+            Dim screen As New RequestETN
+            screen.Show()
+            Go(screen, "Save to file")
+            Dim saved = Opened()
+            Assert.Equal(Application.UserAppDataPath & "/barcode-qrcode-vbnet1.png", saved)
+            Assert.Equal("25.5", Decode(saved)(2))
+        End Using
+    End Sub
 End Class
