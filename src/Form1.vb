@@ -12,6 +12,8 @@ Public Class Form1
                 payment.ShowDialog()
             End Using
         End If
+        ' The Alerts page is opened at start, so that alerts kept enabled are checked from the start.
+        If CBool(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "IsRegistered", False)) Then ShowPage(Alerts)
     End Sub
 
     Sub ShowPage(page As Form)
@@ -52,6 +54,8 @@ Public Class Form1
         Using currency As New localcurrency
             currency.ShowDialog()
         End Using
+        ' A Trade History page opened before shows its totals in the chosen currency.
+        pagepanel.Controls.OfType(Of trade_history)().FirstOrDefault()?.updatetable()
     End Sub
 
     Private Sub HelpMenu_Click(sender As Object, e As EventArgs) Handles HelpMenu.Click

@@ -51,6 +51,7 @@ Public Class StartTests
     Public Sub RegisteredStartOpensTheMainWindowAndEveryMenuEntryItsScreen()
         SetValue("IsRegistered", "True")
         SetValue("ETNWallet", "etn-test-wallet")
+        SetValue("AlertsEnabled", "True")
         Dim dialog As String = Nothing
         Using answers As New Dialogs("100", Sub(currency)
                                                 dialog = currency.Name
@@ -59,6 +60,8 @@ Public Class StartTests
             Dim main As New Form1
             main.Show()
             Assert.True(main.Visible)
+            ' Alerts kept enabled are checked from the start, with no visit to Price Alerts.
+            Assert.True(main.pagepanel.Controls.OfType(Of Alerts)().Single().Timer1.Enabled)
             Dim pages = {main.PricesMenu, main.ChartsMenu, main.AlertsMenu, main.HistoryMenu, main.RequestMenu}
             Dim names = {"prices_exchanges", "chartingvb", "Alerts", "trade_history", "RequestETN"}
             For i = 0 To pages.Length - 1

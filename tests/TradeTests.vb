@@ -14,7 +14,7 @@ Public Class TradeTests
     End Function
 
     ''' <summary>Saves a trade through the entry screen that Deposit or Withdraw opens, as a user fills it in.</summary>
-    Private Shared Sub Save(button As Button, type As String, amount As String, price As String, tofrom As String)
+    Friend Shared Sub Save(button As Button, type As String, amount As String, price As String, tofrom As String)
         Dim fill = Sub(screen As trade_transaction)
                        screen.typebox.SelectedItem = type
                        screen.amountbox.Text = amount
