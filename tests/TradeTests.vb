@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Sparks
 
 Public Class TradeTests
@@ -116,6 +117,38 @@ Public Class TradeTests
         Assert.Equal({"9", "10"}, Enumerable.Range(0, 2).Select(Function(row) Cell(history, 3, row)))
         Assert.Null(history.historytable.GetControlFromPosition(0, 2))
         Assert.Equal("19", history.total_etnadded.Text)
+    End Sub
+
+    Private Const WM_KEYDOWN As Integer = &H100, WM_CHAR As Integer = &H102
+
+    ''' <summary>Posts a key message to a box, to be handled in the message loop as a key press is.</summary>
+    Private Shared Sub Press(box As Control, message As Integer, key As Integer)
+        Dim forms = GetType(Control).Assembly
+        Dim msg = forms.GetType("System.Windows.Forms.Msg")
+        forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).
+            Invoke(Nothing, {box.Handle, [Enum].ToObject(msg, message), New IntPtr(key), IntPtr.Zero})
+    End Sub
+
+    <Fact>
+    Public Sub AnAmountEmptiedByAKeyShowsTheErrorAndTheEntryGoesOn()
+        ' The program's start, My.Application, hands an exception that an event leaves to its dialog.
+        Assert.NotNull(Global.Sparks.My.MyProject.Application)
+        Dim history As New trade_history
+        history.Show()
+        Dim screen = Entry("Deposit")
+        screen.typebox.SelectedItem = "Mined"
+        Using answers As New Dialogs()
+            Press(screen.amountbox, WM_KEYDOWN, Keys.End)
+            Press(screen.amountbox, WM_KEYDOWN, Keys.Back)
+            Pump(300)
+            ' Shown once and closed, as by Ignore; "Exception details" is the first label of Mono's dialog.
+            Assert.Equal({"Exception details"}, answers.Prompts)
+        End Using
+        Press(screen.amountbox, WM_CHAR, AscW("5"c))
+        Pump(300)
+        screen.Button1.PerformClick()
+        history.updatetable()
+        Assert.Equal("5", Cell(history, 3, 0))
     End Sub
 
 End Class
