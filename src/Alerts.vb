@@ -32,6 +32,7 @@ Public Class Alerts
         ' working directory.
         Sqlitecomm.CommandText = "CREATE TABLE IF NOT EXISTS [ALERTS] ([Id]     INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT,[EXCHANGE]   NVARCHAR(2048) NULL,[BASE]   NVARCHAR(2048) NULL,[MODE]   NVARCHAR(2048) NULL, [VALUE]   NVARCHAR(2048) NULL,[TYPE]   NVARCHAR(2048) NULL)"
         Sqlitecomm.ExecuteNonQuery()
+        sqliteconn.Close()
 
         Generatetable()
         If soundenabled Then
@@ -51,11 +52,11 @@ Public Class Alerts
 
     Private Sub Enabledbox_CheckedChanged(sender As Object, e As EventArgs) Handles enabledbox.CheckedChanged
         If enabledbox.Checked Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsEnabled", True)
             Timer1.Start()
         Else
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsEnabled", False)
             Timer1.Stop()
         End If
@@ -128,17 +129,19 @@ Public Class Alerts
             Me.TableLayoutPanel1.Controls.Add(typetxt, 5, TableLayoutPanel1.RowCount)
             Me.TableLayoutPanel1.RowCount += 1
         End While
+        retval.Close()
+        sqliteconn.Close()
         TableLayoutPanel1.ResumeLayout()
     End Sub
 
     Private Sub Soundbox_CheckedChanged(sender As Object, e As EventArgs) Handles soundbox.CheckedChanged
         If soundbox.Checked Then
             soundenabled = True
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsSound", True)
         Else
             soundenabled = False
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsSound", False)
         End If
     End Sub
@@ -156,6 +159,7 @@ Public Class Alerts
         ' The Name is parsed as an integer before it is concatenated into the SQL.
         sqlitecomm.CommandText = "DELETE FROM ALERTS WHERE ID = " & Int32.Parse(sender.name)
         sqlitecomm.ExecuteNonQuery()
+        sqliteconn.Close()
         TableLayoutPanel1.SuspendLayout()
         TableLayoutPanel1.Controls.Clear()
         TableLayoutPanel1.ResumeLayout()
@@ -213,6 +217,7 @@ Public Class Alerts
             sqlitecomm.Parameters.AddWithValue("@value", value)
             sqlitecomm.Parameters.AddWithValue("@type", thetype)
             sqlitecomm.ExecuteNonQuery()
+            sqliteconn.Close()
             TableLayoutPanel1.SuspendLayout()
             TableLayoutPanel1.Controls.Clear()
             TableLayoutPanel1.ResumeLayout()
@@ -270,6 +275,7 @@ Public Class Alerts
             Dim sqlitecomm As SQLiteCommand = sqliteconn.CreateCommand
             sqlitecomm.CommandText = "DELETE FROM ALERTS WHERE ID = " & id
             sqlitecomm.ExecuteNonQuery()
+            sqliteconn.Close()
             TableLayoutPanel1.SuspendLayout()
             TableLayoutPanel1.Controls.Clear()
             ' RowCount is reset so that Generatetable rebuilds the grid from row 0.
@@ -304,9 +310,16 @@ Public Class Alerts
             Dim response As System.Net.HttpWebResponse = Nothing
             ' The ticker is fetched again for every alert row on every tick.
             request = System.Net.WebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/tickers")
-            response = request.GetResponse()
+            ' Offline, or on an HTTP error, this tick checks nothing; the next tick tries again.
+            Try
+                response = request.GetResponse()
+            Catch ex As WebException
+                ex.Response?.Close()
+                Exit Sub
+            End Try
             Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
             Dim responsetext As String = sr.ReadToEnd()
+            response.Close()
             ' The ticker text is cut at each "identifier". Piece xi-1 ends with the "target" of
             ' the ticker whose identifier opens piece xi, so the loop starts at 1 and reads both
             ' pieces.
@@ -349,16 +362,14 @@ Public Class Alerts
 
                     End Select
                     If bookexchange.ToLower = scanexchange.ToLower Then
-                        ' Removing the point and leading zeros turns the price into a whole count
-                        ' of its smallest digits. For example "0.00000123" becomes "123", which is
-                        ' 123 sats only when the ticker gives 8 decimals.
-                        scaneth = ethval.Replace(".", "")
-                        scaneth = scaneth.TrimStart("0"c)
-                        scanbtc = btcval.Replace(".", "")
-                        scanbtc = scanbtc.TrimStart("0"c)
+                        ' The ticker writes its prices with a point. A BTC price is counted in
+                        ' whole sats (1e-8 BTC) and an ETH price in eths (1e-7 ETH). For example
+                        ' 0.00000123 BTC is 123 sats.
+                        scaneth = Math.Round(Decimal.Parse(ethval, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture) * 10000000)
+                        scanbtc = Math.Round(Decimal.Parse(btcval, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture) * 100000000)
                         ' FormatNumber rounds to 4 places using the current culture, so "0.00512"
-                        ' becomes "$0.0051".
-                        scanusd = "$" & FormatNumber(usdval, 4)
+                        ' becomes "0.0051".
+                        scanusd = FormatNumber(Double.Parse(usdval, Globalization.CultureInfo.InvariantCulture), 4)
                         scanvol = FormatNumber(thevol, 4)
                         ' If scanbase is none of btc, eth or usd, thebase stays 0.
                         Dim thebase As Decimal

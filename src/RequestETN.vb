@@ -25,12 +25,12 @@ Public Class RequestETN
             If etnwallet.Equals("x") Then
                 valid = False
                 etnwallet = InputBox("You have not setup a valid ETN Wallet address." & vbCrLf & "Please do so now.", "Request ETN")
-                My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+                My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", etnwallet)
             ElseIf Not etnwallet.ToLower.Contains("etn-") And etnwallet.Length <= 9 Then
                 valid = False
                 etnwallet = InputBox("You have not setup a valid ETN Wallet address." & vbCrLf & "Please do so now.", "Request ETN")
-                My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+                My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", etnwallet)
             Else
                 valid = True
@@ -58,6 +58,8 @@ Public Class RequestETN
 
         If a.Contains("Copy") Then
 
+            ' Until a code is drawn there is nothing to copy.
+            If PictureBox1.Image Is Nothing Then Exit Sub
             Clipboard.SetImage(PictureBox1.Image)
 
             MsgBox("Copied to clipboard", MsgBoxStyle.OkOnly, "Request ETN")
@@ -71,7 +73,8 @@ Public Class RequestETN
 
             Dim savepath = Application.UserAppDataPath
 
-            ' The file exists only after Drawqrcode has run once.
+            ' The file is this screen's only after Drawqrcode has drawn a code.
+            If PictureBox1.ImageLocation Is Nothing Then Exit Sub
             Process.Start(savepath & "/barcode-qrcode-vbnet1.png")
 
         ElseIf a.Contains("Post") Then
@@ -91,6 +94,8 @@ Public Class RequestETN
 
     Sub Drawqrcode()
 
+        ' A cancelled prompt leaves the amount or wallet empty, and no code is drawn without both.
+        If etnamount = "" Or etnwallet = "" Then Exit Sub
         amountbox.Text = "@ " + etnamount + " ETN"
 
         walletbox.Text = "to: " + etnwallet
@@ -133,10 +138,12 @@ Public Class RequestETN
     Sub getamount()
 
         valid = False
+        Dim previousamount = etnamount
 
         While valid = False
             etnamount = InputBox("Amount Requested:", "Request ETN", etnamount)
             If etnamount.Equals("") Or etnamount Is Nothing Then
+                etnamount = previousamount
                 valid = False
                 Exit Sub
             ElseIf IsNumeric(etnamount) AndAlso Decimal.Parse(etnamount) > 0 Then
@@ -159,17 +166,19 @@ Public Class RequestETN
 
         While valid = False
             etnwallet = InputBox("Enter ETN wallet address.", "Request ETN", etnwallet)
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", etnwallet)
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
+            If etnwallet <> "" Then My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", etnwallet)
             If Not etnwallet.ToLower.Contains("etn-") And etnwallet.Length <= 9 Then
                 valid = False
                 etnwallet = InputBox("You have not enetered a valid ETN Wallet address." & vbCrLf & "Please do so now.", "Request ETN", etnwallet)
-                My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
-                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", etnwallet)
+                My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
+                If etnwallet <> "" Then My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", etnwallet)
             Else
                 valid = True
             End If
             If etnwallet.Equals("") Or etnwallet Is Nothing Then
+                ' A cancelled prompt keeps the saved wallet.
+                etnwallet = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", "x")
                 Exit Sub
             End If
         End While

@@ -46,7 +46,7 @@ Public Class chartingvb
             base_usd.Checked = False
             base_eth.Checked = False
             currency = "btc"
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartbase", currency)
             Application.DoEvents()
             loadgraph()
@@ -162,6 +162,7 @@ Public Class chartingvb
                 httpResponse = httpRequest.GetResponse
                 Dim streamReader As New IO.StreamReader(httpResponse.GetResponseStream)
                 Dim WholeFile As String = streamReader.ReadToEnd
+                httpResponse.Close()
 
                 ' The response is split by hand. The text after the first colon holds the first
                 ' array, and splitting it on commas gives alternating pieces like "[[time" and
@@ -176,10 +177,10 @@ Public Class chartingvb
                 Dim DirtyJSON2 = splitarray2(n * 2 * points - 1)
                 Dim Searchitem = DirtyJSON2.Replace(":", "").Replace("""", "").Replace("]", "").Replace("[", "")
 
-                Dim currencyvalue = Decimal.Parse(Searchitem, Globalization.NumberStyles.Float)
+                Dim currencyvalue = Decimal.Parse(Searchitem, Globalization.NumberStyles.Float, CultureInfo.InvariantCulture)
 
                 If currency = "eth" Or currency = "btc" Then
-                    currencyvalue = Decimal.Parse(Searchitem, Globalization.NumberStyles.Float)
+                    currencyvalue = Decimal.Parse(Searchitem, Globalization.NumberStyles.Float, CultureInfo.InvariantCulture)
 
                 End If
                 Dim displaysign As String = ""
@@ -203,10 +204,9 @@ Public Class chartingvb
                 Dim currencyvaluetext = Math.Round(currencyvalue, sigdig).ToString
 
                 If currency = "eth" Or currency = "btc" Then
-                    ' Dropping the decimal point turns the rounded value into a whole count at
-                    ' sigdig places. For example, 0.00000123 BTC rounded to 8 places becomes 123
-                    ' satoshis.
-                    currencyvaluetext = CLng(currencyvaluetext.ToString.Replace(".", "")).ToString
+                    ' The rounded value is counted in units of sigdig places. For example,
+                    ' 0.00000123 BTC rounded to 8 places becomes 123 satoshis.
+                    currencyvaluetext = CLng(Math.Round(currencyvalue, sigdig) * 10 ^ sigdig).ToString
                 End If
 
                 ' currencyvaluetext is a String; late binding converts it to a number for these
@@ -247,10 +247,11 @@ Public Class chartingvb
                     Chart1.ChartAreas(0).AxisY.Interval = 20
                 Case ("btc")
                     ' The axis spans 95% to 105% in multiples of 10, with about five steps.
-                    ' Example: lowest 100 and highest 200 give 100, 210 and an interval of 19.
-                    Chart1.ChartAreas(0).AxisY.Minimum = Math.Ceiling((Math.Round(lowestvalue / 100 * 95, 0)) / 10) * 10
+                    ' Example: lowest 100 and highest 200 give 90, 210 and an interval of 19. A
+                    ' range under about three sats gives 0, which leaves the interval automatic.
+                    Chart1.ChartAreas(0).AxisY.Minimum = Math.Floor((Math.Round(lowestvalue / 100 * 95, 0)) / 10) * 10
                     Chart1.ChartAreas(0).AxisY.Maximum = Math.Ceiling((Math.Round(highestvalue / 100 * 105, 0)) / 10) * 10
-                    Chart1.ChartAreas(0).AxisY.Interval = Math.Ceiling((Math.Round((highestvalue - lowestvalue) / 5, 0)) - 1)
+                    Chart1.ChartAreas(0).AxisY.Interval = Math.Max(0, Math.Ceiling((Math.Round((highestvalue - lowestvalue) / 5, 0)) - 1))
                 Case ("usd")
                     ' The axis spans 90% to 110% at three decimals, with fixed steps of 0.002.
                     ' Example: lowest 0.010 and highest 0.012 give 0.009 and 0.013.
@@ -272,9 +273,9 @@ Public Class chartingvb
                     Chart1.ChartAreas(0).AxisY.Maximum = Math.Ceiling((Math.Round(highestvalue / 100 * 115, 0)) / 10) * 10
                     Chart1.ChartAreas(0).AxisY.Interval = 20
                 Case ("btc")
-                    Chart1.ChartAreas(0).AxisY.Minimum = Math.Ceiling((Math.Round(lowestvalue / 100 * 95, 0)) / 10) * 10
+                    Chart1.ChartAreas(0).AxisY.Minimum = Math.Floor((Math.Round(lowestvalue / 100 * 95, 0)) / 10) * 10
                     Chart1.ChartAreas(0).AxisY.Maximum = Math.Ceiling((Math.Round(highestvalue / 100 * 105, 0)) / 10) * 10
-                    Chart1.ChartAreas(0).AxisY.Interval = Math.Ceiling((Math.Round((highestvalue - lowestvalue) / 5, 0)) - 1)
+                    Chart1.ChartAreas(0).AxisY.Interval = Math.Max(0, Math.Ceiling((Math.Round((highestvalue - lowestvalue) / 5, 0)) - 1))
                 Case ("usd")
                     Chart1.ChartAreas(0).AxisY.Minimum = Math.Round(lowestvalue / 100 * 90, 3)
                     Chart1.ChartAreas(0).AxisY.Maximum = Math.Round(highestvalue / 100 * 110, 3)
@@ -296,7 +297,7 @@ Public Class chartingvb
             base_usd.Checked = False
             base_btc.Checked = False
             currency = "eth"
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartbase", currency)
             Application.DoEvents()
             loadgraph()
@@ -314,7 +315,7 @@ Public Class chartingvb
             t_3month.Checked = False
             t_1year.Checked = False
             days = 600
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartdays", days)
             Application.DoEvents()
             loadgraph()
@@ -329,7 +330,7 @@ Public Class chartingvb
             t_3month.Checked = False
             t_1year.Checked = False
             days = 31
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartdays", days)
             Application.DoEvents()
             loadgraph()
@@ -344,7 +345,7 @@ Public Class chartingvb
             t_3month.Checked = False
             t_1year.Checked = False
             days = 7
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartdays", days)
             Application.DoEvents()
             loadgraph()
@@ -359,7 +360,7 @@ Public Class chartingvb
             t_3month.Checked = False
             t_1year.Checked = False
             days = 1
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartdays", days)
             Application.DoEvents()
             loadgraph()
@@ -374,7 +375,7 @@ Public Class chartingvb
             t_today.Checked = False
             t_3month.Checked = False
             days = 365
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartdays", days)
             Application.DoEvents()
             loadgraph()
@@ -390,7 +391,7 @@ Public Class chartingvb
             t_today.Checked = False
             t_1year.Checked = False
             days = 92
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartdays", days)
             Application.DoEvents()
             loadgraph()
@@ -402,7 +403,7 @@ Public Class chartingvb
             base_btc.Checked = False
             base_eth.Checked = False
             currency = "usd"
-            My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+            My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks", "chartbase", currency)
             Application.DoEvents()
             loadgraph()

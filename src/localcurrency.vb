@@ -20,8 +20,10 @@ Public Class localcurrency
 
     Private Sub acceptbutton_Click(sender As Object, e As EventArgs) Handles acceptbuttonx.Click
 
+        ' Only a currency of the list is kept; with none selected the dialog stays open.
+        If currencybox.SelectedItem Is Nothing Then Exit Sub
         Dim selectedcurrencyx As Object = currencybox.SelectedItem.ToString()
-        My.Computer.Registry.CurrentUser.CreateSubKey("Sparks")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks",
                                       "LocalCurrency", selectedcurrencyx)
 

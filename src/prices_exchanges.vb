@@ -1,6 +1,7 @@
 Option Compare Text
 Imports System.IO
 Imports System.Net
+Imports System.Globalization
 
 Public Class prices_exchanges
     Private Sub prices_exchanges_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -33,11 +34,17 @@ Public Class prices_exchanges
 
         Dim response As HttpWebResponse = Nothing
         request = DirectCast(WebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/tickers"), HttpWebRequest)
-        ' A network or HTTP error throws here, out of Load or Tick.
-        response = DirectCast(request.GetResponse(), HttpWebResponse)
+        ' On a network or HTTP error the labels keep their values until the next tick.
+        Try
+            response = DirectCast(request.GetResponse(), HttpWebResponse)
+        Catch ex As WebException
+            ex.Response?.Close()
+            Exit Sub
+        End Try
         Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
         Dim rawresp As String
         rawresp = reader.ReadToEnd()
+        response.Close()
         Dim split() As String
         ' Each "identifier" piece pairs with its neighbours: the ticker's "target" is read from
         ' the piece before, and its exchange name from the piece after. If the text has no
@@ -64,21 +71,21 @@ Public Class prices_exchanges
                 ' indexes read the wrong value or go out of range.
                 split3 = Strings.Split(value2(3), "btc")
                 Dim satprice
-                satprice = split3(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                satprice = Double.Parse(split3(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
                 Dim split4
                 split4 = Strings.Split(value2(4), "eth")
                 Dim ethprice
-                ethprice = split4(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                ethprice = Double.Parse(split4(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
                 Dim split5
                 split5 = Strings.Split(value2(5), "usd")
                 Dim usdprice
-                usdprice = split5(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                usdprice = Double.Parse(split5(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
                 Dim split6
                 split6 = Strings.Split(value2(7), "volume")
                 Dim split7
                 split7 = Strings.Split(split6(1), "btc")
                 Dim volume
-                volume = split7(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                volume = Double.Parse(split7(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
 
                 ' Exchanges not listed are ignored, and their labels keep their last value. The
                 ' "quoine" entries fill the liquid labels.

@@ -33,6 +33,7 @@ Public Class trade_history
         ' non-null values there.
         command2.CommandText = "CREATE TABLE IF NOT EXISTS [HISTORY] ([Id]     INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT,[DATE]   NVARCHAR(2048) NULL,[TYPE]   NVARCHAR(2048) NULL,[ETNAMOUNT]   NVARCHAR(2048) NULL, [EXCHANGERATE]   NVARCHAR(2048) NULL,[USDTVALUE]   NVARCHAR(2048) NULL, [LOCALVALUE]   NVARCHAR(2048) NULL, [FROMX]   NVARCHAR(2048) NULL, [TOX]   NVARCHAR(2048) NULL, [PURCHASEWITH]   NVARCHAR(2048) NULL )"
         command2.ExecuteNonQuery()
+        connection.Close()
         ' Setting SelectedIndex raises SelectedIndexChanged, and each handler calls updatetable,
         ' so loading refreshes the table more than once.
         ComboBox1.SelectedIndex = 0
@@ -64,6 +65,8 @@ Public Class trade_history
         command = connection.CreateCommand()
         command.CommandText = "DELETE FROM HISTORY WHERE ID = " & Integer.Parse(sender.name)
         Dim reader As SQLiteDataReader = command.ExecuteReader()
+        reader.Close()
+        connection.Close()
         updatetable()
     End Sub
 
@@ -78,6 +81,9 @@ Public Class trade_history
         totaletnwithdrawn = 0
         totaletndeposited = 0
         historytable.SuspendLayout()
+        For Each cell In historytable.Controls.Cast(Of Control)().ToList()
+            cell.Dispose()
+        Next
         historytable.Controls.Clear()
         historytable.ResumeLayout()
         Dim connection As SQLiteConnection
@@ -183,6 +189,8 @@ Public Class trade_history
 
             historytable.RowCount = historytable.RowCount + 1
         End While
+        reader.Close()
+        connection.Close()
         historytable.ResumeLayout()
         ' Rates are fetched after the rows are listed and before the value totals that use them.
         ' Every refresh, including each sort change, makes two web requests.
@@ -246,28 +254,41 @@ Public Class trade_history
         Dim LocalCurrency = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "LocalCurrency", "USD")
 
         request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=" & LocalCurrency & "")
-        response = request.GetResponse()
+        ' Offline, the rates stay 0 and the table and totals are still shown.
+        Try
+            response = request.GetResponse()
+        Catch ex As Net.WebException
+            ex.Response?.Close()
+            Exit Sub
+        End Try
         reader = New IO.StreamReader(response.GetResponseStream)
         Dim readerx = reader.ReadToEnd
+        response.Close()
         ' This relies on the layout of the response text. The first occurrence of the currency
         ' code must be followed, before the next comma, by two ": " separators with the price
         ' after the second. If that layout is not there, the index or Decimal.Parse throws.
         Dim item1 As Object = Split(readerx, LocalCurrency)
         Dim item2 As Object = Split(item1(1), ",")
         Dim item3 As Object = Split(item2(0), ": ")
-        Dim valuex As Decimal = Decimal.Parse(item3(2))
+        Dim valuex As Decimal = Decimal.Parse(item3(2), Globalization.CultureInfo.InvariantCulture)
         ' The local rate is kept to 2 places and the USD rate to 4, so value totals in local
         ' currency carry less precision.
         ETNtoLocalexchangerate = Math.Round(valuex, 2, MidpointRounding.AwayFromZero)
 
         request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=USD")
-        response = request.GetResponse()
+        Try
+            response = request.GetResponse()
+        Catch ex As Net.WebException
+            ex.Response?.Close()
+            Exit Sub
+        End Try
         reader = New IO.StreamReader(response.GetResponseStream)
         readerx = reader.ReadToEnd
+        response.Close()
         item1 = Split(readerx, "USD")
         item2 = Split(item1(1), ",")
         item3 = Split(item2(0), ": ")
-        valuex = Decimal.Parse(item3(2))
+        valuex = Decimal.Parse(item3(2), Globalization.CultureInfo.InvariantCulture)
         ETNtoUSDexchangerate = Math.Round(valuex, 4, MidpointRounding.AwayFromZero)
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged

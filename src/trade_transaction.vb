@@ -143,32 +143,32 @@ Public Class trade_transaction
                     usdvaluex = ((-localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                     purchasedwith_currency = localcurrencyx
                 Case "Sell: local"
-                    usdvaluex = ((amountx * (Decimal.Parse(pricex) / 100000000) * Decimal.Parse(usdrate)))
-                    localvaluex = ((amountx * (Decimal.Parse(pricex) / 100000000) * Decimal.Parse(exchangerate)))
+                    localvaluex = (Decimal.Parse(amountx) * Decimal.Parse(pricex))
+                    usdvaluex = ((localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                     purchasedwith_currency = localcurrencyx
                 Case "Mined: Free"
-                    usdvaluex = (amountx * (Decimal.Parse(usdrate) / 10000000))
-                    localvaluex = (amountx * (Decimal.Parse(exchangerate) / 10000000))
+                    usdvaluex = (amountx * Decimal.Parse(usdrate))
+                    localvaluex = (amountx * Decimal.Parse(exchangerate))
                 Case "Donate In: Free"
-                    usdvaluex = (amountx * (Decimal.Parse(usdrate) / 100000000))
-                    localvaluex = (amountx * (Decimal.Parse(exchangerate) / 100000000))
+                    usdvaluex = (amountx * Decimal.Parse(usdrate))
+                    localvaluex = (amountx * Decimal.Parse(exchangerate))
                 Case "Donate Out: Free"
-                    usdvaluex = (0 - (amountx * (Decimal.Parse(usdrate) / 100000000)))
-                    localvaluex = (0 - (amountx * (Decimal.Parse(exchangerate) / 100000000)))
+                    usdvaluex = (0 - (amountx * Decimal.Parse(usdrate)))
+                    localvaluex = (0 - (amountx * Decimal.Parse(exchangerate)))
                 Case "Transfer In: Free"
-                    usdvaluex = (amountx * (Decimal.Parse(usdrate) / 100000000))
-                    localvaluex = (amountx * (Decimal.Parse(exchangerate) / 100000000))
+                    usdvaluex = (amountx * Decimal.Parse(usdrate))
+                    localvaluex = (amountx * Decimal.Parse(exchangerate))
                 Case "Transfer Out: Free"
-                    usdvaluex = (0 - (amountx * (Decimal.Parse(usdrate) / 100000000)))
-                    localvaluex = (0 - (amountx * (Decimal.Parse(exchangerate) / 100000000)))
+                    usdvaluex = (0 - (amountx * Decimal.Parse(usdrate)))
+                    localvaluex = (0 - (amountx * Decimal.Parse(exchangerate)))
 
                 Case "Purchase"
-                    usdvaluex = (0 - (amountx * (Decimal.Parse(usdrate) / 100000000)))
-                    localvaluex = (0 - (amountx * (Decimal.Parse(exchangerate) / 100000000)))
+                    usdvaluex = (0 - (amountx * Decimal.Parse(usdrate)))
+                    localvaluex = (0 - (amountx * Decimal.Parse(exchangerate)))
 
                 Case "Vendor Sale"
-                    usdvaluex = (amountx * (Decimal.Parse(usdrate) / 100000000))
-                    localvaluex = (amountx * (Decimal.Parse(exchangerate) / 100000000))
+                    usdvaluex = (amountx * Decimal.Parse(usdrate))
+                    localvaluex = (amountx * Decimal.Parse(exchangerate))
 
                 Case Else
                     usdvaluex = 0
@@ -322,7 +322,7 @@ Public Class trade_transaction
 
         datex = DateTimePicker1.Value.ToShortDateString
         typex = typebox.SelectedItem.ToString
-        amountx = Decimal.Parse(amountbox.Text)
+        Decimal.TryParse(amountbox.Text, amountx)
         tofromx = tofrombox.Text
         tofrombox_label = tofrom.Text
         purchasewith = methodbox.SelectedItem.ToString
@@ -339,12 +339,17 @@ Public Class trade_transaction
         Dim httpreq As System.Net.HttpWebRequest
         Dim httpresp As System.Net.HttpWebResponse = Nothing
         httpreq = System.Net.HttpWebRequest.Create(My.Settings.PriceTickerApi & "/ticker/" & coinexcode & "/?convert=" & localcurrencyx & "")
-        ' A failed request throws here and nothing below runs, so both rate boxes keep their
-        ' previous text.
-        httpresp = httpreq.GetResponse()
+        ' A failed request ends the fetch here, so both rate boxes keep their previous text.
+        Try
+            httpresp = httpreq.GetResponse()
+        Catch ex As System.Net.WebException
+            ex.Response?.Close()
+            Exit Sub
+        End Try
         Dim httpreadr As New System.IO.StreamReader(httpresp.GetResponseStream())
         Dim datastreamxxx1 As String
         datastreamxxx1 = httpreadr.ReadToEnd()
+        httpresp.Close()
 
         ' The rate is cut out of the response text rather than parsed as JSON. The text after the
         ' first occurrence of the currency code is taken up to the first comma, then split on ":
@@ -356,7 +361,7 @@ Public Class trade_transaction
         Dim outputsplit3 As Object = Split(outputsplit2(0), ": ")
 
         Dim valuex As Decimal
-        valuex = Decimal.Parse(outputsplit3(2))
+        valuex = Decimal.Parse(outputsplit3(2), Globalization.CultureInfo.InvariantCulture)
 
         ' Assigning the box raises localratebox_TextChanged, so updateprices runs at once, still
         ' with the old USD rate. Setting the USD box below runs it again with both new rates.
@@ -365,15 +370,21 @@ Public Class trade_transaction
         '----- 
 
         httpreq = System.Net.HttpWebRequest.Create(My.Settings.PriceTickerApi & "/ticker/" & coinexcode & "/?convert=USD")
-        httpresp = httpreq.GetResponse()
+        Try
+            httpresp = httpreq.GetResponse()
+        Catch ex As System.Net.WebException
+            ex.Response?.Close()
+            Exit Sub
+        End Try
         httpreadr = New System.IO.StreamReader(httpresp.GetResponseStream())
         datastreamxxx1 = httpreadr.ReadToEnd()
+        httpresp.Close()
 
         outputsplit1 = Split(datastreamxxx1, "USD")
         outputsplit2 = Split(outputsplit1(1), ",")
         outputsplit3 = Split(outputsplit2(0), ": ")
 
-        valuex = Decimal.Parse(outputsplit3(2))
+        valuex = Decimal.Parse(outputsplit3(2), Globalization.CultureInfo.InvariantCulture)
 
         ' The USD rate keeps 4 decimals and the local rate keeps 2, both with midpoints rounded
         ' away from zero. For example, 0.01235 becomes 0.0124 here.
@@ -531,14 +542,17 @@ Public Class trade_transaction
 
 
         datex = DateTimePicker1.Value.ToShortDateString
-        typex = typebox.SelectedItem.ToString
-        amountx = Decimal.Parse(amountbox.Text)
+        typex = typebox.Text
+        ' An amount that does not read as a number counts as zero.
+        Decimal.TryParse(amountbox.Text, amountx)
         tofromx = tofrombox.Text
         tofrombox_label = tofrom.Text
         purchasewith = methodbox.SelectedItem.ToString
         pricex = pricebox.Text
         usdrate = usdratebox.Text
         exchangerate = localratebox.Text
+        ' A price or rate box that is emptied or half typed leaves the displayed values unchanged.
+        If Not (Decimal.TryParse(pricex, Nothing) And Decimal.TryParse(usdrate, Nothing) And Decimal.TryParse(exchangerate, Nothing)) Then Exit Sub
 
         Dim purchasedwith_currency As String
         Dim usdvaluex As String
@@ -575,8 +589,8 @@ Public Class trade_transaction
                     localvaluex = (0 - (Decimal.Parse(amountx) * Decimal.Parse(pricex)))
                     usdvaluex = ((-localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                 Case "Sell: local"
-                    localvaluex = ((amountx * Decimal.Parse(localvaluex)))
-                    usdvaluex = ((amountx) * Decimal.Parse(usdrate))
+                    localvaluex = (Decimal.Parse(amountx) * Decimal.Parse(pricex))
+                    usdvaluex = ((localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                 Case "Mined: Free"
                     usdvaluex = (amountx * Decimal.Parse(usdrate))
                     localvaluex = (amountx * Decimal.Parse(localvaluex))
@@ -585,24 +599,24 @@ Public Class trade_transaction
                     localvaluex = (amountx * Decimal.Parse(localvaluex))
                 Case "Donate Out: Free"
                     usdvaluex = (0 - (amountx * Decimal.Parse(usdrate)))
-                    localvaluex = (amountx * Decimal.Parse(localvaluex))
+                    localvaluex = (0 - (amountx * Decimal.Parse(localvaluex)))
                 Case "Transfer In: Free"
                     usdvaluex = (amountx * Decimal.Parse(usdrate))
                     localvaluex = (amountx * Decimal.Parse(localvaluex))
                 Case "Transfer Out: Free"
                     usdvaluex = (0 - (amountx * Decimal.Parse(usdrate)))
-                    localvaluex = (amountx * Decimal.Parse(localvaluex))
+                    localvaluex = (0 - (amountx * Decimal.Parse(localvaluex)))
 
                 Case "Purchase"
                     usdvaluex = (0 - (amountx * Decimal.Parse(usdrate)))
-                    localvaluex = (amountx * Decimal.Parse(localvaluex))
+                    localvaluex = (0 - (amountx * Decimal.Parse(localvaluex)))
 
                 Case "Vendor Sale"
                     usdvaluex = (amountx * Decimal.Parse(usdrate))
                     localvaluex = (amountx * Decimal.Parse(localvaluex))
                 Case Else
                     usdvaluex = (amountx * Decimal.Parse(usdrate))
-                    localvaluex = (amountx * (Decimal.Parse(exchangerate) / 100000000))
+                    localvaluex = (amountx * Decimal.Parse(exchangerate))
 
             End Select
 

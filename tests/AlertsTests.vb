@@ -58,6 +58,21 @@ Public Class AlertsTests
     End Sub
 
     <Fact>
+    Public Sub AFailingServiceSkipsTheCheckAndAUsdAlertReadsInACommaCulture()
+        CommaCulture()
+        Dim screen As New Alerts
+        screen.Show()
+        Add(screen, "Kucoin", "USD", "Above", 0.01D, "One Off")
+        Offline("CoinPriceApi")
+        screen.Timertick()
+        Assert.Equal({"Kucoin Above USD 0,01 One Off"}, Rows(screen))
+        Global.Sparks.My.MySettings.Default("CoinPriceApi") = Service.BaseAddress
+        ' 0.0123 USD is above 0.01: the one-off alert fires and goes.
+        screen.Timertick()
+        Assert.Empty(Rows(screen))
+    End Sub
+
+    <Fact>
     Public Sub EnabledAndSoundAreKept()
         Dim screen As New Alerts
         screen.Show()

@@ -34,12 +34,22 @@ Public Class ChartTests
         screen.base_eth.Checked = True
         Assert.Equal({270.0, 360.0, 20.0}, Axis(screen))
         screen.base_btc.Checked = True
-        Assert.Equal({150.0, 170.0, 0.0}, Axis(screen))
+        Assert.Equal({140.0, 170.0, 0.0}, Axis(screen))
         Assert.Equal("ETN - BTC", screen.Chart1.Titles(0).Text)
         Assert.Equal("btc", GetValue("chartbase"))
         Dim again As New chartingvb
         again.Show()
         Assert.True(again.base_btc.Checked)
         Assert.Equal("satoshis", again.Chart1.ChartAreas(0).AxisY.Title)
+    End Sub
+
+    <Fact>
+    Public Sub PricesReadTheSameInACommaCulture()
+        CommaCulture()
+        SetValue("chartbase", "btc")
+        Dim screen As New chartingvb
+        screen.Show()
+        Assert.Equal(7, screen.Chart1.Series(0).Points.Count)
+        Assert.Equal({140.0, 170.0, 0.0}, Axis(screen))
     End Sub
 End Class

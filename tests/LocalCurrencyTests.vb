@@ -36,4 +36,15 @@ Public Class LocalCurrencyTests
         ' 0.0123 USD at 14.1 ZAR a dollar.
         Assert.Equal("0.17", entry.localratebox.Text)
     End Sub
+
+    <Fact>
+    Public Sub AcceptWithNoCurrencySelectedKeepsTheDialogOpen()
+        SetValue("LocalCurrency", "XYZ")
+        Dim screen As New localcurrency
+        screen.Show()
+        Assert.Null(screen.currencybox.SelectedItem)
+        screen.acceptbuttonx.PerformClick()
+        Assert.True(screen.Visible)
+        Assert.Equal("XYZ", GetValue("LocalCurrency"))
+    End Sub
 End Class

@@ -21,6 +21,26 @@ Public Class PricesTests
     End Sub
 
     <Fact>
+    Public Sub AFailingServiceLeavesTheRowsUntilTheNextRefresh()
+        Offline("CoinPriceApi")
+        Dim screen As New prices_exchanges
+        screen.Show()
+        Dim empty = screen.kucoinsats.Text
+        Global.Sparks.My.MySettings.Default("CoinPriceApi") = Service.BaseAddress
+        screen.updatex()
+        Assert.NotEqual(empty, screen.kucoinsats.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PricesShowInTheUsersCulture()
+        CommaCulture()
+        Dim screen As New prices_exchanges
+        screen.Show()
+        Assert.Equal("0,00000154", screen.kucoinsats.Text)
+        Assert.Equal("$0,0123", screen.kucoinusdt.Text)
+    End Sub
+
+    <Fact>
     Public Sub LogoClickOpensTheExchangesSite()
         Dim screen As New prices_exchanges
         screen.Show()

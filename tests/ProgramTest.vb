@@ -15,6 +15,7 @@ Public MustInherit Class ProgramTest
     Protected Const SparksKey As String = "HKEY_CURRENT_USER\Software\Sparks"
     Private ReadOnly saved As New Dictionary(Of String, Object)
     Private ReadOnly startFolder As String = Environment.CurrentDirectory
+    Private ReadOnly startCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "sparks-test-" & Path.GetRandomFileName())
 
     Shared Sub New()
@@ -43,6 +44,7 @@ Public MustInherit Class ProgramTest
             open.Dispose()
         Next
         Environment.CurrentDirectory = startFolder
+        Threading.Thread.CurrentThread.CurrentCulture = startCulture
         Using key = Registry.CurrentUser.CreateSubKey("Software\Sparks")
             For Each name In key.GetValueNames()
                 key.DeleteValue(name)
@@ -65,6 +67,16 @@ Public MustInherit Class ProgramTest
     Protected Shared Function GetValue(name As String) As Object
         Return Registry.GetValue(SparksKey, name, Nothing)
     End Function
+
+    ''' <summary>Makes a service of the program fail: the stand-in answers 404 to its path, to which the program's own path is only a query.</summary>
+    Protected Shared Sub Offline(setting As String)
+        Global.Sparks.My.MySettings.Default(setting) = Service.BaseAddress & "/offline?"
+    End Sub
+
+    ''' <summary>A user whose culture writes numbers with a decimal comma.</summary>
+    Protected Shared Sub CommaCulture()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+    End Sub
 
     ''' <summary>What the program handed to the stand-in opener (stubs/xdg-open), once its log is written.</summary>
     Protected Function Opened() As String

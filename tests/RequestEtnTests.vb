@@ -61,6 +61,27 @@ Public Class RequestEtnTests
     End Sub
 
     <Fact>
+    Public Sub CancelledPromptsKeepAmountAndWalletAndDrawNoCodeWithoutThem()
+        SetValue("ETNWallet", "etn-test-wallet")
+        Using answers As New Dialogs(Nothing, "250", Nothing, Nothing, Nothing)
+            Dim screen As New RequestETN
+            screen.Show()
+            Assert.Null(screen.PictureBox1.ImageLocation)
+            Go(screen, "Copy to clipboard")
+            Go(screen, "Save to file")
+            Pump(300)
+            Assert.False(IO.File.Exists(IO.Path.Combine(Folder, "xdg-open.log")))
+            Go(screen, "Change ETN amount")
+            Go(screen, "Change wallet address")
+            Assert.Equal("etn-test-wallet", GetValue("ETNWallet"))
+            Assert.Equal({"etn-test-wallet", "250"}, Decode(screen.PictureBox1.ImageLocation).Where(Function(part, i) i <> 1))
+            Go(screen, "Change ETN amount")
+            Assert.Equal("250", Decode(screen.PictureBox1.ImageLocation)(2))
+            Assert.Equal(5, answers.Prompts.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveToFileOpensTheSavedPicture()
         SetValue("ETNWallet", "etn-test-wallet")
         Using answers As New Dialogs("25.5")

@@ -15,9 +15,10 @@ Public Class TradeTests
     End Function
 
     ''' <summary>Saves a trade through the entry screen that Deposit or Withdraw opens, as a user fills it in.</summary>
-    Friend Shared Sub Save(button As Button, type As String, amount As String, price As String, tofrom As String)
+    Friend Shared Sub Save(button As Button, type As String, amount As String, price As String, tofrom As String, Optional method As String = Nothing)
         Dim fill = Sub(screen As trade_transaction)
                        screen.typebox.SelectedItem = type
+                       If method IsNot Nothing Then screen.methodbox.SelectedItem = method
                        screen.amountbox.Text = amount
                        screen.pricebox.Text = price
                        If tofrom IsNot Nothing Then screen.tofrombox.Text = tofrom
@@ -108,9 +109,13 @@ Public Class TradeTests
         For Each amount In {"9", "10", "8"}
             Save(history.depositbutton, "Mined", amount, "0", Nothing)
         Next
+        Dim listed = history.historytable.GetControlFromPosition(3, 0)
         history.ComboBox1.SelectedItem = "AMOUNT (ETN)"
         ' The amounts are stored as text, so "10" sorts first.
         Assert.Equal({"10", "8", "9"}, Enumerable.Range(0, 3).Select(Function(row) Cell(history, 3, row)))
+        Assert.True(listed.IsDisposed)
+        ' Mined ETN is valued at the rate of the day, 0.0123 USD.
+        Assert.Equal("$0.1230", Cell(history, 8, 0))
         history.ComboBox2.SelectedItem = "Descending"
         Assert.Equal({"9", "8", "10"}, Enumerable.Range(0, 3).Select(Function(row) Cell(history, 3, row)))
         CType(history.historytable.GetControlFromPosition(0, 1), Button).PerformClick()
@@ -119,18 +124,72 @@ Public Class TradeTests
         Assert.Equal("19", history.total_etnadded.Text)
     End Sub
 
-    Private Const WM_KEYDOWN As Integer = &H100, WM_CHAR As Integer = &H102
+    <Fact>
+    Public Sub ALocalSaleIsValuedAtItsPrice()
+        SetValue("LocalCurrency", "USD")
+        Dim history As New trade_history
+        history.Show()
+        ' 100 ETN at 0.02 local (USD here, whose ETN rate shows as 0.01) is 2, or 200 ETN at 0.0123 USD.
+        Save(history.withdrawbutton, "Exchange: Sell", "100", "0.02", "Buyer", "Sell: local")
+        Assert.Equal({2.46D, 2D}, {8, 9}.Select(Function(column) Decimal.Parse(Cell(history, column, 0).TrimStart("$"c))))
+    End Sub
 
-    ''' <summary>Posts a key message to a box, to be handled in the message loop as a key press is.</summary>
+    <Fact>
+    Public Sub ThePreviewWaitsForATypeAndAnAmountThatReadAsNumbers()
+        Dim screen = Entry("Deposit")
+        screen.methodbox.SelectedItem = "Buy: Sats"
+        screen.amountbox.Text = "100"
+        screen.amountbox.Text = ""
+        screen.typebox.SelectedItem = "Exchange: Buy"
+        Assert.Equal(8000D, Decimal.Parse(screen.usdratebox.Text))
+        screen.amountbox.Text = "1000"
+        screen.pricebox.Text = ""
+        screen.pricebox.Text = "150"
+        Assert.Equal("$-12.0000", screen.usdvalueboxX.Text)
+        screen.amountbox.Text = "."
+        Assert.Equal("$-12.0000", screen.usdvalueboxX.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OfflineTheEntryKeepsItsRatesAndTheHistoryItsRows()
+        Dim history As New trade_history
+        history.Show()
+        Save(history.depositbutton, "Mined", "1000", "0", Nothing)
+        Offline("PriceTickerApi")
+        history.updatetable()
+        Assert.Equal("1000", Cell(history, 3, 0))
+        Assert.Equal("1000", history.total_etninwallet.Text)
+        Dim screen = Entry("Withdraw")
+        Global.Sparks.My.MySettings.Default("PriceTickerApi") = Service.BaseAddress
+        screen.typebox.SelectedItem = "Exchange: Sell"
+        Offline("PriceTickerApi")
+        screen.methodbox.SelectedItem = "Sell: eths"
+        Assert.Equal(8000D, Decimal.Parse(screen.usdratebox.Text))
+    End Sub
+
+    <Fact>
+    Public Sub RatesReadTheServicesPointInACommaCulture()
+        CommaCulture()
+        Dim history As New trade_history
+        history.Show()
+        Save(history.depositbutton, "Mined", "1000", "0", Nothing)
+        Assert.Equal("$12,30", history.total_etnvalueusd.Text)
+        Assert.Equal("$12,3000", Cell(history, 8, 0))
+    End Sub
+
+    Private Const WM_KEYDOWN As Integer = &H100, WM_KEYUP As Integer = &H101, WM_CHAR As Integer = &H102
+
+    ''' <summary>Posts a key message to a control and lets the message loop handle it, as a key press is.</summary>
     Private Shared Sub Press(box As Control, message As Integer, key As Integer)
         Dim forms = GetType(Control).Assembly
         Dim msg = forms.GetType("System.Windows.Forms.Msg")
         forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).
             Invoke(Nothing, {box.Handle, [Enum].ToObject(msg, message), New IntPtr(key), IntPtr.Zero})
+        Pump(100)
     End Sub
 
     <Fact>
-    Public Sub AnAmountEmptiedByAKeyShowsTheErrorAndTheEntryGoesOn()
+    Public Sub AnAmountThatIsNoNumberShowsTheErrorOnSaveAndTheEntryGoesOn()
         ' The program's start, My.Application, hands an exception that an event leaves to its dialog.
         Assert.NotNull(Global.Sparks.My.MyProject.Application)
         Dim history As New trade_history
@@ -138,14 +197,18 @@ Public Class TradeTests
         Dim screen = Entry("Deposit")
         screen.typebox.SelectedItem = "Mined"
         Using answers As New Dialogs()
+            ' Emptied and half typed, the amount leaves the preview as it is.
             Press(screen.amountbox, WM_KEYDOWN, Keys.End)
             Press(screen.amountbox, WM_KEYDOWN, Keys.Back)
-            Pump(300)
+            Press(screen.amountbox, WM_CHAR, AscW("."c))
+            Assert.Empty(answers.Prompts)
+            Press(screen.Button1, WM_KEYDOWN, Keys.Space)
+            Press(screen.Button1, WM_KEYUP, Keys.Space)
             ' Shown once and closed, as by Ignore; "Exception details" is the first label of Mono's dialog.
             Assert.Equal({"Exception details"}, answers.Prompts)
         End Using
+        Press(screen.amountbox, WM_KEYDOWN, Keys.Back)
         Press(screen.amountbox, WM_CHAR, AscW("5"c))
-        Pump(300)
         screen.Button1.PerformClick()
         history.updatetable()
         Assert.Equal("5", Cell(history, 3, 0))

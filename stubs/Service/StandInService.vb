@@ -67,8 +67,7 @@ Public Class StandInService
             Dim bytes = Text.Encoding.UTF8.GetBytes(body)
             context.Response.StatusCode = status
             context.Response.ContentType = "application/json"
-            ' Chunked, as web services commonly answer: Mono's client keeps the connection of a short
-            ' fixed-length answer busy until the program closes the response, which it never does.
+            ' Chunked, as web services commonly answer.
             context.Response.SendChunked = True
             context.Response.OutputStream.Write(bytes, 0, bytes.Length)
             context.Response.Close()
