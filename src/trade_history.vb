@@ -242,8 +242,6 @@ Public Class trade_history
             total_profitpercent.ForeColor = Color.DarkRed
             total_profitusd.ForeColor = Color.DarkRed
         End If
-
-        connection.Close()
     End Sub
 
     Sub getetnusdtrate()
