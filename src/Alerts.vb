@@ -2,16 +2,13 @@ Option Compare Text
 Imports System.Net
 Imports System.IO
 Imports System.Data.SQLite
-Imports Newtonsoft.Json
-Imports System.Security.Cryptography
-Imports System.Drawing.Text
 
 Public Class Alerts
     Dim base, value, exchange, mode, thetype As String
-    Dim soundenabled, Enabledx As Boolean
+    Dim soundenabled, alertsenabled As Boolean
     Dim id As String
     Dim scanbtc, scaneth, scanusd, scanvol, scanmode, scanbase, scanvalue, scanexchange As String
-    Dim alertfoundx As Boolean
+    Dim alertmatched As Boolean
     Private Sub Alerts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.DoubleBuffered = True
         basebox.SelectedIndex = 0
@@ -20,7 +17,7 @@ Public Class Alerts
         alerttypebox.SelectedIndex = 0
         ' Returns False when the value is missing. SetValue stores a Boolean as the text "True" or
         ' "False", which is converted back here.
-        Enabledx = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsEnabled", False)
+        alertsenabled = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsEnabled", False)
         soundenabled = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "AlertsSound", False)
 
         Dim dbPath As String = "Data Source=database.alerts;Version=3;"
@@ -40,7 +37,7 @@ Public Class Alerts
         Else
             soundbox.Checked = False
         End If
-        If Enabledx Then
+        If alertsenabled Then
             enabledbox.Checked = True
             ' The timer ticks every 60000 ms and only runs while alerts are enabled.
             Timer1.Start()
@@ -71,7 +68,6 @@ Public Class Alerts
         Dim sqliteconn As New SQLiteConnection(dbPath)
         sqliteconn.Open()
         Dim Sqlitecomm As SQLiteCommand = sqliteconn.CreateCommand
-        Sqlitecomm = sqliteconn.CreateCommand
         Sqlitecomm.CommandText = "SELECT * FROM ALERTS ORDER BY ID ASC"
         Dim retval = Sqlitecomm.ExecuteReader()
         TableLayoutPanel1.RowCount = 0
@@ -116,10 +112,10 @@ Public Class Alerts
             delbox.Text = "X"
             delbox.TextAlign = ContentAlignment.MiddleCenter
             delbox.Margin = New Padding(0, 10, 0, 10)
-            ' Deletealert and Updatex parse this Name back to the row Id.
+            ' Deletealert and Checkalerts parse this Name back to the row Id.
             delbox.Name = id.ToString
             AddHandler delbox.Click, AddressOf Deletealert
-            ' Columns: 0 delete, 1 exchange, 2 mode, 3 base, 4 value, 5 type. Updatex reads the
+            ' Columns: 0 delete, 1 exchange, 2 mode, 3 base, 4 value, 5 type. Checkalerts reads the
             ' cells by these positions.
             Me.TableLayoutPanel1.Controls.Add(delbox, 0, TableLayoutPanel1.RowCount)
             Me.TableLayoutPanel1.Controls.Add(exchangetxt, 1, TableLayoutPanel1.RowCount)
@@ -148,7 +144,7 @@ Public Class Alerts
 
 
     Sub Timertick() Handles Timer1.Tick
-        Updatex()
+        Checkalerts()
     End Sub
 
     Sub Deletealert(sender As Object, e As EventArgs)
@@ -167,7 +163,7 @@ Public Class Alerts
     End Sub
 
     Private Sub Addalertbox_Click(sender As Object, e As EventArgs) Handles addalertbox.Click
-        Dim gotexchange, gotbase, gotvalue, gotmode, canadd As Boolean
+        Dim gotexchange, gotbase, gotvalue, gotmode As Boolean
 
         If exchangebox.SelectedItem.ToString <> Nothing And exchangebox.SelectedItem.ToString <> "" Then
             exchange = exchangebox.SelectedItem.ToString
@@ -195,7 +191,7 @@ Public Class Alerts
         End If
         ' Zero is rejected, and any other value is stored as text and parsed back as Decimal when
         ' compared.
-        If Convert.ToDouble(valuebox.Value) <> 0 Then
+        If valuebox.Value <> 0 Then
             value = valuebox.Value
             gotvalue = True
         Else
@@ -227,7 +223,7 @@ Public Class Alerts
 
     ''' <summary>
     ''' USD prices are compared with 4 decimals. BTC and ETH are compared as the digit counts built
-    ''' in Updatex, so only whole numbers are allowed.
+    ''' in Checkalerts, so only whole numbers are allowed.
     ''' </summary>
     Private Sub Basebox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles basebox.SelectedIndexChanged
         Dim selbase = basebox.SelectedItem.ToString
@@ -243,14 +239,14 @@ Public Class Alerts
     ''' <summary>
     ''' Plays the optional sound, shows the balloon, and deletes the alert if it is one-off.
     ''' </summary>
-    Sub Alertfound(exchange As String, base As String, mode As String, value As String, typex As String, id As Integer)
+    Sub Alertfound(exchange As String, base As String, mode As String, value As String, alerttype As String, id As Integer)
         Dim fullpath As String = AppDomain.CurrentDomain.BaseDirectory
         If soundenabled Then
             ' WaitToComplete blocks the UI thread until the sound ends, so the balloon appears
             ' only afterwards.
             My.Computer.Audio.Play(fullpath & "/Resources/magic.wav", AudioPlayMode.WaitToComplete)
         End If
-        Dim thebase
+        Dim thebase As String
         Select Case base.ToUpper
             Case "BTC"
                 thebase = "Sats"
@@ -260,7 +256,6 @@ Public Class Alerts
                 thebase = "USD"
         End Select
         NotifyIcon1.Visible = True
-        NotifyIcon1.Icon = System.Drawing.SystemIcons.Application
         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
         NotifyIcon1.Icon = New Drawing.Icon("Resources/sparks.ico")
         NotifyIcon1.BalloonTipTitle = "Sparks"
@@ -268,7 +263,7 @@ Public Class Alerts
         NotifyIcon1.ShowBalloonTip(2000)
         ' "One Off" alerts are removed once they fire. "Repeating" alerts stay and can fire again
         ' on every tick.
-        If typex.ToLower.Contains("one") Then
+        If alerttype.ToLower.Contains("one") Then
             Dim dbPath As String = "Data Source=database.alerts;Version=3;"
             Dim sqliteconn As New SQLiteConnection(dbPath)
             sqliteconn.Open()
@@ -285,8 +280,8 @@ Public Class Alerts
         End If
 
     End Sub
-    Sub Updatex()
-        alertfoundx = False
+    Sub Checkalerts()
+        alertmatched = False
         ' Alerts are read back from the grid, not the database. This depends on the column layout
         ' built in Generatetable, and the loop stops at the first row with no delete button.
         For i = 0 To TableLayoutPanel1.RowCount - 1
@@ -306,10 +301,10 @@ Public Class Alerts
             Dim arr = baselbl.Text.Split(" ")
             scanbase = arr(0)
             scanvalue = valuelbl.Text
-            Dim request As System.Net.HttpWebRequest
-            Dim response As System.Net.HttpWebResponse = Nothing
+            Dim request As HttpWebRequest
+            Dim response As HttpWebResponse = Nothing
             ' The ticker is fetched again for every alert row on every tick.
-            request = System.Net.WebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/tickers")
+            request = WebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/tickers")
             ' Offline, or on an HTTP error, this tick checks nothing; the next tick tries again.
             Try
                 response = request.GetResponse()
@@ -336,16 +331,16 @@ Public Class Alerts
                     ' volume), so any change in the response's field order shifts every value read
                     ' here.
                     Dim btcx = Split(cgtickersplit(xi), ",")
-                    Dim bookexchange = btcx(0).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                    Dim bookexchange = btcx(0).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", "")
                     Dim btcvalue = Split(btcx(3), "btc")
-                    Dim btcval = btcvalue(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                    Dim btcval = btcvalue(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", "")
                     Dim ethvalue = Split(btcx(4), "eth")
-                    Dim ethval = ethvalue(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                    Dim ethval = ethvalue(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", "")
                     Dim usdvalue = Split(btcx(5), "usd")
-                    Dim usdval = usdvalue(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                    Dim usdval = usdvalue(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", "")
                     Dim volume = Split(btcx(7), "volume")
                     Dim btcvol = Split(volume(1), "btc")
-                    Dim thevol = btcvol(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                    Dim thevol = btcvol(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", "")
                     ' Ticker identifiers are renamed to the names in exchangebox, because the
                     ' match below compares them to the stored exchange text.
                     Select Case bookexchange.ToLower
@@ -383,23 +378,23 @@ Public Class Alerts
                         End Select
                         ' This is reset for each matching ticker, so one alert can fire once per
                         ' ticker it matches in the same pass.
-                        alertfoundx = False
+                        alertmatched = False
                         Select Case scanmode.ToLower
                             Case "equals"
-                                If Decimal.Parse(thebase) = Decimal.Parse(scanvalue) Then
-                                    alertfoundx = True
+                                If thebase = Decimal.Parse(scanvalue) Then
+                                    alertmatched = True
                                 End If
                             Case "above"
-                                If Decimal.Parse(thebase) > Decimal.Parse(scanvalue) Then
-                                    alertfoundx = True
+                                If thebase > Decimal.Parse(scanvalue) Then
+                                    alertmatched = True
                                 End If
                             Case "below"
-                                If Decimal.Parse(thebase) < Decimal.Parse(scanvalue) Then
-                                    alertfoundx = True
+                                If thebase < Decimal.Parse(scanvalue) Then
+                                    alertmatched = True
                                 End If
                         End Select
-                        If alertfoundx = True Then
-                            alertfoundx = False
+                        If alertmatched = True Then
+                            alertmatched = False
                             Alertfound(scanexchange, scanbase, scanmode, scanvalue, thetype, id)
                         End If
                     End If
@@ -410,8 +405,8 @@ Public Class Alerts
 
     End Sub
 
-    Private Sub NotifyIcon1_DoubleClick(sender As Object, e As EventArgs) Handles NotifyIcon1.Click
-        Me.WindowState() = FormWindowState.Maximized
+    Private Sub NotifyIcon1_Click(sender As Object, e As EventArgs) Handles NotifyIcon1.Click
+        Me.WindowState = FormWindowState.Maximized
         Me.ShowInTaskbar = True
         NotifyIcon1.Visible = False
     End Sub
