@@ -5,7 +5,7 @@ Imports System.Globalization
 
 Public Class prices_exchanges
     Private Sub prices_exchanges_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        updatex()
+        updateprices()
         ' Lets the form paint the first results before the timer starts.
         Application.DoEvents()
         ' 10000 ms is a refresh every ten seconds.
@@ -15,19 +15,11 @@ Public Class prices_exchanges
 
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs)
-
-    End Sub
-
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs)
-
-    End Sub
-
     ''' <summary>
     ''' Fetches all tickers for the coin and writes each known exchange's BTC pair into its row of
     ''' labels. This runs on the UI thread, so the form stalls until the request returns.
     ''' </summary>
-    Sub updatex()
+    Sub updateprices()
 
 
         Dim request As HttpWebRequest
@@ -45,47 +37,47 @@ Public Class prices_exchanges
         Dim rawresp As String
         rawresp = reader.ReadToEnd()
         response.Close()
-        Dim split() As String
+        Dim pieces() As String
         ' Each "identifier" piece pairs with its neighbours: the ticker's "target" is read from
         ' the piece before, and its exchange name from the piece after. If the text has no
         ' "identifier", the loop never runs and no label changes.
-        split = Strings.Split(rawresp, "identifier")
-        For i = 1 To split.Length - 1
-            Dim split2
-            split2 = Strings.Split(split(i - 1), "target")
-            Dim value
-            value = Strings.Split(split2(1), ",")
+        pieces = Strings.Split(rawresp, "identifier")
+        For i = 1 To pieces.Length - 1
+            Dim targetsplit
+            targetsplit = Strings.Split(pieces(i - 1), "target")
+            Dim targetfields
+            targetfields = Strings.Split(targetsplit(1), ",")
             Dim market
             ' Strips JSON quotes, braces, colons and spaces so the bare target remains. Only
             ' BTC-quoted tickers are shown.
-            market = value(0).Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
+            market = targetfields(0).Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
             If market = "BTC" Then
 
-                Dim value2
-                value2 = Strings.Split(split(i), ",")
+                Dim fields
+                fields = Strings.Split(pieces(i), ",")
                 Dim exchange
-                exchange = value2(0).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", "")
-                Dim split3
+                exchange = fields(0).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", "")
+                Dim btcsplit
                 ' Fields are picked by comma position (3 btc, 4 eth, 5 usd, 7 volume), so the
                 ' response must keep this field order. A shift or a missing field makes these
                 ' indexes read the wrong value or go out of range.
-                split3 = Strings.Split(value2(3), "btc")
+                btcsplit = Strings.Split(fields(3), "btc")
                 Dim satprice
-                satprice = Double.Parse(split3(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
-                Dim split4
-                split4 = Strings.Split(value2(4), "eth")
+                satprice = Double.Parse(btcsplit(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
+                Dim ethsplit
+                ethsplit = Strings.Split(fields(4), "eth")
                 Dim ethprice
-                ethprice = Double.Parse(split4(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
-                Dim split5
-                split5 = Strings.Split(value2(5), "usd")
+                ethprice = Double.Parse(ethsplit(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
+                Dim usdsplit
+                usdsplit = Strings.Split(fields(5), "usd")
                 Dim usdprice
-                usdprice = Double.Parse(split5(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
-                Dim split6
-                split6 = Strings.Split(value2(7), "volume")
-                Dim split7
-                split7 = Strings.Split(split6(1), "btc")
+                usdprice = Double.Parse(usdsplit(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
+                Dim volumesplit
+                volumesplit = Strings.Split(fields(7), "volume")
+                Dim volumebtcsplit
+                volumebtcsplit = Strings.Split(volumesplit(1), "btc")
                 Dim volume
-                volume = Double.Parse(split7(1).Replace(" ", "").Replace(":", "").Replace(" ", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
+                volume = Double.Parse(volumebtcsplit(1).Replace(" ", "").Replace(":", "").Replace("""", "").Replace("}", "").Replace("{", ""), CultureInfo.InvariantCulture)
 
                 ' Exchanges not listed are ignored, and their labels keep their last value. The
                 ' "quoine" entries fill the liquid labels.
@@ -143,18 +135,18 @@ Public Class prices_exchanges
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        updatex()
+        updateprices()
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Process.Start("http://www.coinbene.com")
     End Sub
 
-    Private Sub PictureBox3_Click_1(sender As Object, e As EventArgs) Handles PictureBox3.Click
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         Process.Start("http://www.cryptopia.co.nz")
     End Sub
 
-    Private Sub PictureBox5_Click_1(sender As Object, e As EventArgs) Handles PictureBox5.Click
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
         Process.Start("http://www.hitbtc.com")
     End Sub
 

@@ -27,7 +27,7 @@ Public Class PricesTests
         screen.Show()
         Dim empty = screen.kucoinsats.Text
         Global.Sparks.My.MySettings.Default("CoinPriceApi") = Service.BaseAddress
-        screen.updatex()
+        screen.updateprices()
         Assert.NotEqual(empty, screen.kucoinsats.Text)
     End Sub
 
