@@ -124,30 +124,29 @@ Public Class chartingvb
 
         ' The chart holds at most one series, always named "$USD" whatever the currency, and it is
         ' taken to sit at index 0.
-        If Chart1.Series.IndexOf("$USD") = -1 Then
-        Else
+        If Chart1.Series.IndexOf("$USD") <> -1 Then
             Chart1.Series.RemoveAt(0)
         End If
 
         newseries.Name = "$USD"
         newseries.ChartType = DataVisualization.Charting.SeriesChartType.Line
         Try
-            Dim Scale As Integer
-            ' temp keeps the loop count (24 samples for today) and the hourly flag after days is
+            Dim pointindex As Integer
+            ' samplecount keeps the loop count (24 samples for today) and the hourly flag after days is
             ' restored.
-            Dim temp As Object = days
+            Dim samplecount As Integer = days
             If days = 24 Then
                 days = 1
             End If
 
-            Dim n As Object = 1
-            While n < temp + 1
+            Dim n As Integer = 1
+            While n < samplecount + 1
                 ' Labels come from the local clock, not the response timestamps. Sample n is dated
                 ' days-n days back, so for 7 days n=1 is six days ago and n=7 is today.
-                Dim DATE2 As DateTime = DateTime.Now.AddDays(0 - days + n)
+                Dim sampledate As DateTime = DateTime.Now.AddDays(0 - days + n)
                 Dim charttime As String
-                If Not temp = 24 Then
-                    charttime = DATE2.ToString("dd-MM-yyyy", CultureInfo.InvariantCulture)
+                If Not samplecount = 24 Then
+                    charttime = sampledate.ToString("dd-MM-yyyy", CultureInfo.InvariantCulture)
                     Chart1.ChartAreas(0).AxisX.Title = "Date"
                 Else
                     charttime = 24 - n
@@ -161,28 +160,24 @@ Public Class chartingvb
                 Dim httpRequest As Net.HttpWebRequest = Net.HttpWebRequest.Create(My.Settings.CoinPriceApi & "/coins/electroneum/market_chart?vs_currency=" & currency & "&days=" & days)
                 httpResponse = httpRequest.GetResponse
                 Dim streamReader As New IO.StreamReader(httpResponse.GetResponseStream)
-                Dim WholeFile As String = streamReader.ReadToEnd
+                Dim responsetext As String = streamReader.ReadToEnd
                 httpResponse.Close()
 
                 ' The response is split by hand. The text after the first colon holds the first
                 ' array, and splitting it on commas gives alternating pieces like "[[time" and
                 ' "price]", so every odd index is a price.
-                Dim splitarray() As String = Split(WholeFile, ":")
+                Dim splitarray() As String = Split(responsetext, ":")
                 Dim splitarray2 = Split(splitarray(1), ",")
 
                 ' Sample n reads the price of pair n*points-1 (0-based), so points is the stride
                 ' in pairs. Example: 7 days with points 24 and n=2 gives index 95, the price of
-                ' pair 47. The response must hold at least temp*points pairs, or the index runs
+                ' pair 47. The response must hold at least samplecount*points pairs, or the index runs
                 ' past the array and the Catch path plots only the points gathered so far.
-                Dim DirtyJSON2 = splitarray2(n * 2 * points - 1)
-                Dim Searchitem = DirtyJSON2.Replace(":", "").Replace("""", "").Replace("]", "").Replace("[", "")
+                Dim pricepiece = splitarray2(n * 2 * points - 1)
+                Dim pricetext = pricepiece.Replace(":", "").Replace("""", "").Replace("]", "").Replace("[", "")
 
-                Dim currencyvalue = Decimal.Parse(Searchitem, Globalization.NumberStyles.Float, CultureInfo.InvariantCulture)
+                Dim currencyvalue = Decimal.Parse(pricetext, Globalization.NumberStyles.Float, CultureInfo.InvariantCulture)
 
-                If currency = "eth" Or currency = "btc" Then
-                    currencyvalue = Decimal.Parse(Searchitem, Globalization.NumberStyles.Float, CultureInfo.InvariantCulture)
-
-                End If
                 Dim displaysign As String = ""
                 Dim sigdig As Integer
                 Select Case currency.ToLower
@@ -221,18 +216,18 @@ Public Class chartingvb
                     lowestvalue = currencyvaluetext
                 End If
 
-                newseries.Label = currencyvaluetext.ToString
+                newseries.Label = currencyvaluetext
 
-                Scale = newseries.Points.AddXY(charttime, currencyvaluetext)
+                pointindex = newseries.Points.AddXY(charttime, currencyvaluetext)
                 newseries.Font = New Font("Times", 12)
                 ' Only periods up to 31 days get per-point labels and markers. Today counts as 1
                 ' again here.
                 If days < 32 Then
-                    newseries.Points(Scale).Label = displaysign & (currencyvaluetext.ToString)
-                    newseries.Points(Scale).MarkerStyle = DataVisualization.Charting.MarkerStyle.Square
+                    newseries.Points(pointindex).Label = displaysign & currencyvaluetext
+                    newseries.Points(pointindex).MarkerStyle = DataVisualization.Charting.MarkerStyle.Square
                 Else
-                    newseries.Points(Scale).Label = Nothing
-                    newseries.Points(Scale).MarkerStyle = DataVisualization.Charting.MarkerStyle.None
+                    newseries.Points(pointindex).Label = Nothing
+                    newseries.Points(pointindex).MarkerStyle = DataVisualization.Charting.MarkerStyle.None
                 End If
                 n += 1
             End While
