@@ -56,12 +56,11 @@ Public Class trade_history
         updatetable()
     End Sub
 
-    Private Sub btnClick(sender As Object, e As System.EventArgs)
+    Private Sub Deleterow(sender As Object, e As System.EventArgs)
         Dim connection As SQLiteConnection
         connection = New SQLiteConnection("Data Source=database.tradehistory;Version=3;")
         connection.Open()
         Dim command As SQLiteCommand
-        command = connection.CreateCommand()
         command = connection.CreateCommand()
         command.CommandText = "DELETE FROM HISTORY WHERE ID = " & Integer.Parse(sender.name)
         Dim reader As SQLiteDataReader = command.ExecuteReader()
@@ -91,7 +90,6 @@ Public Class trade_history
         connection.Open()
         Dim command As SQLiteCommand
         command = connection.CreateCommand()
-        command = connection.CreateCommand()
         ' The data columns are NVARCHAR, so ORDER BY compares text: an amount of "10" sorts before
         ' "9". orderby and mode come only from the two combo box mappings below.
         command.CommandText = "SELECT * FROM HISTORY ORDER BY " + orderby + " " + mode
@@ -112,15 +110,11 @@ Public Class trade_history
             Dim fromx As String = reader.GetString(7)
             Dim tox As String = reader.GetString(8)
             Dim purchasewith As String = reader.GetString(9)
-            Dim btn1 = New Label()
-            btn1.Text = id
-
-
             Dim delete = New Button()
-            ' The button's Name carries the row Id that btnClick parses to choose the row to
+            ' The button's Name carries the row Id that Deleterow parses to choose the row to
             ' delete.
             delete.Name = id
-            AddHandler delete.Click, AddressOf Me.btnClick
+            AddHandler delete.Click, AddressOf Me.Deleterow
 
             delete.Text = "X"
             delete.BackColor = Color.Red
@@ -130,10 +124,6 @@ Public Class trade_history
 
             Dim col1 = New Label()
             col1.Text = date1
-
-            Dim col1b = New Label()
-            btn1.Text = id
-
 
             Dim col2 = New Label()
             col2.Text = type
@@ -215,8 +205,8 @@ Public Class trade_history
         Dim gainspentlocal As Object = totalsalecostL + totalpurchasecostL
         total_gainspentusd.Text = "$" & Math.Round(gainspentUSD, 2)
         total_gainspentlocal.Text = "$" & Math.Round(gainspentlocal, 2)
-        Dim totaletnvalUSD As Decimal = (totaletninbank * Decimal.Parse(ETNtoUSDexchangerate))
-        Dim totaletnvalLocal As Decimal = (totaletninbank * Decimal.Parse(ETNtoLocalexchangerate))
+        Dim totaletnvalUSD As Decimal = (totaletninbank * ETNtoUSDexchangerate)
+        Dim totaletnvalLocal As Decimal = (totaletninbank * ETNtoLocalexchangerate)
         total_etnvalueusd.Text = "$" & Math.Round(totaletnvalUSD, 2)
         total_etnvaluelocal.Text = "$" & Math.Round(totaletnvalLocal, 2)
         Dim grossprofitUSD As Object = totaletnvalUSD + gainspentUSD
@@ -251,7 +241,7 @@ Public Class trade_history
         ' This falls back to "USD" when the registry value is absent.
         Dim LocalCurrency = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "LocalCurrency", "USD")
 
-        request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=" & LocalCurrency & "")
+        request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=" & LocalCurrency)
         ' Offline, the rates stay 0 and the table and totals are still shown.
         Try
             response = request.GetResponse()
@@ -260,18 +250,18 @@ Public Class trade_history
             Exit Sub
         End Try
         reader = New IO.StreamReader(response.GetResponseStream)
-        Dim readerx = reader.ReadToEnd
+        Dim responsetext = reader.ReadToEnd
         response.Close()
         ' This relies on the layout of the response text. The first occurrence of the currency
         ' code must be followed, before the next comma, by two ": " separators with the price
         ' after the second. If that layout is not there, the index or Decimal.Parse throws.
-        Dim item1 As Object = Split(readerx, LocalCurrency)
+        Dim item1 As Object = Split(responsetext, LocalCurrency)
         Dim item2 As Object = Split(item1(1), ",")
         Dim item3 As Object = Split(item2(0), ": ")
-        Dim valuex As Decimal = Decimal.Parse(item3(2), Globalization.CultureInfo.InvariantCulture)
+        Dim rate As Decimal = Decimal.Parse(item3(2), Globalization.CultureInfo.InvariantCulture)
         ' The local rate is kept to 2 places and the USD rate to 4, so value totals in local
         ' currency carry less precision.
-        ETNtoLocalexchangerate = Math.Round(valuex, 2, MidpointRounding.AwayFromZero)
+        ETNtoLocalexchangerate = Math.Round(rate, 2, MidpointRounding.AwayFromZero)
 
         request = Net.WebRequest.Create(My.Settings.PriceTickerApi & "/ticker/2137/?convert=USD")
         Try
@@ -281,13 +271,13 @@ Public Class trade_history
             Exit Sub
         End Try
         reader = New IO.StreamReader(response.GetResponseStream)
-        readerx = reader.ReadToEnd
+        responsetext = reader.ReadToEnd
         response.Close()
-        item1 = Split(readerx, "USD")
+        item1 = Split(responsetext, "USD")
         item2 = Split(item1(1), ",")
         item3 = Split(item2(0), ": ")
-        valuex = Decimal.Parse(item3(2), Globalization.CultureInfo.InvariantCulture)
-        ETNtoUSDexchangerate = Math.Round(valuex, 4, MidpointRounding.AwayFromZero)
+        rate = Decimal.Parse(item3(2), Globalization.CultureInfo.InvariantCulture)
+        ETNtoUSDexchangerate = Math.Round(rate, 4, MidpointRounding.AwayFromZero)
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Option Compare Text makes these matches case-insensitive. An item with no case leaves
