@@ -55,7 +55,6 @@ Public Class trade_transaction
         ' The prompt appears only when both rates are empty or "0"; one usable rate is enough to
         ' save without asking.
         If canproceed = True And (usdratebox.Text = Nothing Or usdratebox.Text = "" Or usdratebox.Text = "0") And (localratebox.Text = Nothing Or localratebox.Text = "" Or localratebox.Text = "0") Then
-            Dim blank_to_from As String = "To"
             Dim msgboxret As Object = MsgBox("Both USD and Local Currency rates are $0 or empty." & vbNewLine & "Continue?", vbYesNo, "Confirm")
             If msgboxret = MsgBoxResult.Yes Then
                 canproceed = True
@@ -69,10 +68,10 @@ Public Class trade_transaction
         If canproceed = True Then
             ' The relative file name resolves against the process working directory, and the
             ' HISTORY table must already exist there.
-            Dim SQLconnectback As New SQLiteConnection("Data Source=database.tradehistory;Version=3;")
-            Dim SQLcommandback As SQLiteCommand
-            SQLconnectback.Open()
-            SQLcommandback = SQLconnectback.CreateCommand
+            Dim connection As New SQLiteConnection("Data Source=database.tradehistory;Version=3;")
+            Dim command As SQLiteCommand
+            connection.Open()
+            command = connection.CreateCommand
 
             Dim datex As String
             Dim typex As String
@@ -80,7 +79,6 @@ Public Class trade_transaction
             Dim tofromx As String
             Dim tofrombox_label As String
             Dim usdrate As String
-            Dim purchasewith As String
             Dim pricex As String
             Dim exchangerate As String
 
@@ -91,7 +89,6 @@ Public Class trade_transaction
             amountx = Decimal.Parse(amountbox.Text)
             tofromx = tofrombox.Text
             tofrombox_label = tofrom.Text
-            purchasewith = methodbox.SelectedItem.ToString
             pricex = pricebox.Text
             usdrate = usdratebox.Text
             exchangerate = localratebox.Text
@@ -133,17 +130,17 @@ Public Class trade_transaction
                 ' multiplying by the other rate. For example, 2 USD at 0.02 is 100 coins, and at a
                 ' local rate of 0.03 that is 3.
                 Case "Buy: USD"
-                    usdvaluex = (0 - (Decimal.Parse(amountx) * Decimal.Parse(pricex)))
+                    usdvaluex = (0 - (amountx * Decimal.Parse(pricex)))
                     localvaluex = ((-usdvaluex) / Decimal.Parse(usdrate)) * Decimal.Parse(exchangerate)
                 Case "Sell: USD"
-                    usdvaluex = (Decimal.Parse(amountx) * Decimal.Parse(pricex))
+                    usdvaluex = (amountx * Decimal.Parse(pricex))
                     localvaluex = ((usdvaluex) / Decimal.Parse(usdrate)) * Decimal.Parse(exchangerate)
                 Case "Buy: local"
-                    localvaluex = (0 - (Decimal.Parse(amountx) * Decimal.Parse(pricex)))
+                    localvaluex = (0 - (amountx * Decimal.Parse(pricex)))
                     usdvaluex = ((-localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                     purchasedwith_currency = localcurrencyx
                 Case "Sell: local"
-                    localvaluex = (Decimal.Parse(amountx) * Decimal.Parse(pricex))
+                    localvaluex = (amountx * Decimal.Parse(pricex))
                     usdvaluex = ((localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                     purchasedwith_currency = localcurrencyx
                 Case "Mined: Free"
@@ -184,23 +181,23 @@ Public Class trade_transaction
             If tofrombox_label.ToLower = "from:" Then
                 ' A deposit (label "From:") puts the counterpart into FROMX and leaves TOX blank; a
                 ' withdrawal (label "To:") puts it into TOX and leaves FROMX blank.
-                SQLcommandback.CommandText = "INSERT INTO HISTORY (DATE, TYPE, ETNAMOUNT, EXCHANGERATE, USDTVALUE, LOCALVALUE, FROMX, TOX, PURCHASEWITH) VALUES (@date,@type,@amount,@rate,@usdvalue,@localvalue,@tofrom,'',@purchasewith)"
+                command.CommandText = "INSERT INTO HISTORY (DATE, TYPE, ETNAMOUNT, EXCHANGERATE, USDTVALUE, LOCALVALUE, FROMX, TOX, PURCHASEWITH) VALUES (@date,@type,@amount,@rate,@usdvalue,@localvalue,@tofrom,'',@purchasewith)"
             Else
-                SQLcommandback.CommandText = "INSERT INTO HISTORY (DATE, TYPE, ETNAMOUNT, EXCHANGERATE, USDTVALUE, LOCALVALUE, TOX, FROMX, PURCHASEWITH) VALUES (@date,@type,@amount,@rate,@usdvalue,@localvalue,@tofrom,'',@purchasewith);"
+                command.CommandText = "INSERT INTO HISTORY (DATE, TYPE, ETNAMOUNT, EXCHANGERATE, USDTVALUE, LOCALVALUE, TOX, FROMX, PURCHASEWITH) VALUES (@date,@type,@amount,@rate,@usdvalue,@localvalue,@tofrom,'',@purchasewith);"
             End If
-            SQLcommandback.Parameters.AddWithValue("@date", datex)
-            SQLcommandback.Parameters.AddWithValue("@type", typex)
-            SQLcommandback.Parameters.AddWithValue("@amount", CStr(amountx))
+            command.Parameters.AddWithValue("@date", datex)
+            command.Parameters.AddWithValue("@type", typex)
+            command.Parameters.AddWithValue("@amount", CStr(amountx))
             ' The rate column receives the USD rate text exactly as shown, not the local rate.
-            SQLcommandback.Parameters.AddWithValue("@rate", usdrate)
-            SQLcommandback.Parameters.AddWithValue("@usdvalue", usdvaluex)
-            SQLcommandback.Parameters.AddWithValue("@localvalue", localvaluex)
-            SQLcommandback.Parameters.AddWithValue("@tofrom", tofromx)
-            SQLcommandback.Parameters.AddWithValue("@purchasewith", purchasedwith_currency)
-            SQLcommandback.ExecuteNonQuery()
+            command.Parameters.AddWithValue("@rate", usdrate)
+            command.Parameters.AddWithValue("@usdvalue", usdvaluex)
+            command.Parameters.AddWithValue("@localvalue", localvaluex)
+            command.Parameters.AddWithValue("@tofrom", tofromx)
+            command.Parameters.AddWithValue("@purchasewith", purchasedwith_currency)
+            command.ExecuteNonQuery()
             Application.DoEvents()
 
-            SQLconnectback.Close()
+            connection.Close()
             ' Closing ends the dialog once the row is written; Button2 closes it without saving.
             Me.Close()
         End If
@@ -310,25 +307,6 @@ Public Class trade_transaction
         USDratetext.Text = "USD - " & coincode & " exchange rate at time of purchase:"
         localratetext.Text = localcurrencyx & " - " & coincode & " exchange rate at time of purchase:"
 
-        Dim datex As String
-        Dim typex As String
-        Dim amountx As Decimal
-        Dim tofromx As String
-        Dim tofrombox_label As String
-        Dim usdrate As String
-        Dim purchasewith As String
-        Dim pricex As String
-
-
-        datex = DateTimePicker1.Value.ToShortDateString
-        typex = typebox.SelectedItem.ToString
-        Decimal.TryParse(amountbox.Text, amountx)
-        tofromx = tofrombox.Text
-        tofrombox_label = tofrom.Text
-        purchasewith = methodbox.SelectedItem.ToString
-        pricex = pricebox.Text
-        usdrate = usdratebox.Text
-
         ' This shows values from the rates already in the boxes before the online fetch. If the
         ' fetch throws, these earlier values stay on screen.
         updateprices()
@@ -338,7 +316,7 @@ Public Class trade_transaction
 
         Dim httpreq As System.Net.HttpWebRequest
         Dim httpresp As System.Net.HttpWebResponse = Nothing
-        httpreq = System.Net.HttpWebRequest.Create(My.Settings.PriceTickerApi & "/ticker/" & coinexcode & "/?convert=" & localcurrencyx & "")
+        httpreq = System.Net.HttpWebRequest.Create(My.Settings.PriceTickerApi & "/ticker/" & coinexcode & "/?convert=" & localcurrencyx)
         ' A failed request ends the fetch here, so both rate boxes keep their previous text.
         Try
             httpresp = httpreq.GetResponse()
@@ -346,9 +324,9 @@ Public Class trade_transaction
             ex.Response?.Close()
             Exit Sub
         End Try
-        Dim httpreadr As New System.IO.StreamReader(httpresp.GetResponseStream())
-        Dim datastreamxxx1 As String
-        datastreamxxx1 = httpreadr.ReadToEnd()
+        Dim reader As New System.IO.StreamReader(httpresp.GetResponseStream())
+        Dim responsetext As String
+        responsetext = reader.ReadToEnd()
         httpresp.Close()
 
         ' The rate is cut out of the response text rather than parsed as JSON. The text after the
@@ -356,16 +334,16 @@ Public Class trade_transaction
         ' ", and the third piece is read. For example, from ": {"price": 0.0123, ..." the pieces
         ' are quote, {"price", 0.0123. If the code never occurs in the text, index 1 does not
         ' exist and this throws.
-        Dim outputsplit1 As Object = Split(datastreamxxx1, localcurrencyx)
+        Dim outputsplit1 As Object = Split(responsetext, localcurrencyx)
         Dim outputsplit2 As Object = Split(outputsplit1(1), ",")
         Dim outputsplit3 As Object = Split(outputsplit2(0), ": ")
 
-        Dim valuex As Decimal
-        valuex = Decimal.Parse(outputsplit3(2), Globalization.CultureInfo.InvariantCulture)
+        Dim rate As Decimal
+        rate = Decimal.Parse(outputsplit3(2), Globalization.CultureInfo.InvariantCulture)
 
         ' Assigning the box raises localratebox_TextChanged, so updateprices runs at once, still
         ' with the old USD rate. Setting the USD box below runs it again with both new rates.
-        localratebox.Text = Math.Round(valuex, 2, MidpointRounding.AwayFromZero)
+        localratebox.Text = Math.Round(rate, 2, MidpointRounding.AwayFromZero)
 
         '----- 
 
@@ -376,19 +354,19 @@ Public Class trade_transaction
             ex.Response?.Close()
             Exit Sub
         End Try
-        httpreadr = New System.IO.StreamReader(httpresp.GetResponseStream())
-        datastreamxxx1 = httpreadr.ReadToEnd()
+        reader = New System.IO.StreamReader(httpresp.GetResponseStream())
+        responsetext = reader.ReadToEnd()
         httpresp.Close()
 
-        outputsplit1 = Split(datastreamxxx1, "USD")
+        outputsplit1 = Split(responsetext, "USD")
         outputsplit2 = Split(outputsplit1(1), ",")
         outputsplit3 = Split(outputsplit2(0), ": ")
 
-        valuex = Decimal.Parse(outputsplit3(2), Globalization.CultureInfo.InvariantCulture)
+        rate = Decimal.Parse(outputsplit3(2), Globalization.CultureInfo.InvariantCulture)
 
         ' The USD rate keeps 4 decimals and the local rate keeps 2, both with midpoints rounded
         ' away from zero. For example, 0.01235 becomes 0.0124 here.
-        usdratebox.Text = Math.Round(valuex, 4, MidpointRounding.AwayFromZero)
+        usdratebox.Text = Math.Round(rate, 4, MidpointRounding.AwayFromZero)
 
     End Sub
 
@@ -530,31 +508,20 @@ Public Class trade_transaction
             Exit Sub
         End If
 
-        Dim datex As String
-        Dim typex As String
         Dim amountx As Decimal
-        Dim tofromx As String
-        Dim tofrombox_label As String
         Dim usdrate As String
-        Dim purchasewith As String
         Dim pricex As String
         Dim exchangerate As String
 
 
-        datex = DateTimePicker1.Value.ToShortDateString
-        typex = typebox.Text
         ' An amount that does not read as a number counts as zero.
         Decimal.TryParse(amountbox.Text, amountx)
-        tofromx = tofrombox.Text
-        tofrombox_label = tofrom.Text
-        purchasewith = methodbox.SelectedItem.ToString
         pricex = pricebox.Text
         usdrate = usdratebox.Text
         exchangerate = localratebox.Text
         ' A price or rate box that is emptied or half typed leaves the displayed values unchanged.
         If Not (Decimal.TryParse(pricex, Nothing) And Decimal.TryParse(usdrate, Nothing) And Decimal.TryParse(exchangerate, Nothing)) Then Exit Sub
 
-        Dim purchasedwith_currency As String
         Dim usdvaluex As String
         ' The local value starts as the local rate text, so the cases below that read
         ' Decimal.Parse(localvaluex) multiply the amount by that rate. For example, amount 200 at
@@ -580,16 +547,16 @@ Public Class trade_transaction
                     usdvaluex = ((amountx * (Decimal.Parse(pricex) / 10000000) * Decimal.Parse(usdrate)))
                     localvaluex = ((amountx * (Decimal.Parse(pricex) / 10000000) * Decimal.Parse(exchangerate)))
                 Case "Buy: USD"
-                    usdvaluex = (0 - (Decimal.Parse(amountx) * Decimal.Parse(pricex)))
+                    usdvaluex = (0 - (amountx * Decimal.Parse(pricex)))
                     localvaluex = ((-usdvaluex) / Decimal.Parse(usdrate)) * Decimal.Parse(exchangerate)
                 Case "Sell: USD"
-                    usdvaluex = (Decimal.Parse(amountx) * Decimal.Parse(pricex))
+                    usdvaluex = (amountx * Decimal.Parse(pricex))
                     localvaluex = ((usdvaluex) / Decimal.Parse(usdrate)) * Decimal.Parse(exchangerate)
                 Case "Buy: local"
-                    localvaluex = (0 - (Decimal.Parse(amountx) * Decimal.Parse(pricex)))
+                    localvaluex = (0 - (amountx * Decimal.Parse(pricex)))
                     usdvaluex = ((-localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                 Case "Sell: local"
-                    localvaluex = (Decimal.Parse(amountx) * Decimal.Parse(pricex))
+                    localvaluex = (amountx * Decimal.Parse(pricex))
                     usdvaluex = ((localvaluex) / Decimal.Parse(exchangerate)) * Decimal.Parse(usdrate)
                 Case "Mined: Free"
                     usdvaluex = (amountx * Decimal.Parse(usdrate))
