@@ -2,8 +2,7 @@ Imports KeepDynamic.Barcode.Generator
 
 Public Class RequestETN
 
-    Dim qrcodestring As String
-    Dim etnamount, etnwallet, tx_id As String
+    Dim etnamount, etnwallet As String
     Dim valid As Boolean
 
     Private Sub RequestETN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -54,9 +53,9 @@ Public Class RequestETN
             Exit Sub
         End If
 
-        Dim a = ComboBox1.SelectedItem.ToString
+        Dim choice = ComboBox1.SelectedItem.ToString
 
-        If a.Contains("Copy") Then
+        If choice.Contains("Copy") Then
 
             ' Until a code is drawn there is nothing to copy.
             If PictureBox1.Image Is Nothing Then Exit Sub
@@ -64,12 +63,12 @@ Public Class RequestETN
 
             MsgBox("Copied to clipboard", MsgBoxStyle.OkOnly, "Request ETN")
 
-        ElseIf a.Contains("amount") Then
+        ElseIf choice.Contains("amount") Then
 
             getamount()
             Drawqrcode()
 
-        ElseIf a.Contains("Save") Then
+        ElseIf choice.Contains("Save") Then
 
             Dim savepath = Application.UserAppDataPath
 
@@ -77,11 +76,11 @@ Public Class RequestETN
             If PictureBox1.ImageLocation Is Nothing Then Exit Sub
             Process.Start(savepath & "/barcode-qrcode-vbnet1.png")
 
-        ElseIf a.Contains("Post") Then
+        ElseIf choice.Contains("Post") Then
             Exit Sub
 
 
-        ElseIf a.Contains("wallet") Then
+        ElseIf choice.Contains("wallet") Then
 
             getwallet()
             Drawqrcode()
@@ -101,16 +100,16 @@ Public Class RequestETN
         walletbox.Text = "to: " + etnwallet
 
         Dim rnd As New Random
-        Dim number As Int64 = (rnd.Next(1000, 9999))
+        Dim reference As Int64 = rnd.Next(1000, 9999)
 
         ' Adds a 4-digit random value (1000 to 9998, since Next excludes its upper bound) to
         ' 1000000000, so the reference is always 10 digits, e.g. 4321 gives 1000004321.
-        number = 1000000000 + number
+        reference = 1000000000 + reference
 
         Dim qrCode As New QRCode()
 
         ' The QR text is wallet, reference and amount joined by slashes, in that order.
-        qrCode.CodeText = etnwallet & "/" & number & "/" & etnamount
+        qrCode.CodeText = etnwallet & "/" & reference & "/" & etnamount
         qrCode.DataMode = QRCodeDataMode.None
         qrCode.Version = QRCodeVersion.Version06
         qrCode.ECL = QRCodeECL.None
@@ -159,8 +158,6 @@ Public Class RequestETN
     Sub getwallet()
 
         etnwallet = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sparks", "ETNWallet", "x")
-
-        Dim walletinvalid = ""
 
         valid = False
 

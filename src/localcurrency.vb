@@ -22,10 +22,10 @@ Public Class localcurrency
 
         ' Only a currency of the list is kept; with none selected the dialog stays open.
         If currencybox.SelectedItem Is Nothing Then Exit Sub
-        Dim selectedcurrencyx As Object = currencybox.SelectedItem.ToString()
+        Dim selectedcurrency As String = currencybox.SelectedItem.ToString()
         My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sparks").Close()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sparks",
-                                      "LocalCurrency", selectedcurrencyx)
+                                      "LocalCurrency", selectedcurrency)
 
         Me.Close()
 
