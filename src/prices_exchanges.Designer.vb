@@ -74,7 +74,7 @@ Partial Class prices_exchanges
         Me.huobivol = New System.Windows.Forms.Label()
         Me.huobiusdt = New System.Windows.Forms.Label()
         Me.huobieths = New System.Windows.Forms.Label()
-        Me.hubisats = New System.Windows.Forms.Label()
+        Me.huobisats = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
@@ -709,7 +709,7 @@ Partial Class prices_exchanges
         Me.Panel4.Controls.Add(Me.huobivol)
         Me.Panel4.Controls.Add(Me.huobiusdt)
         Me.Panel4.Controls.Add(Me.huobieths)
-        Me.Panel4.Controls.Add(Me.hubisats)
+        Me.Panel4.Controls.Add(Me.huobisats)
         Me.Panel4.Controls.Add(Me.Label25)
         Me.Panel4.Controls.Add(Me.Label26)
         Me.Panel4.Controls.Add(Me.Label27)
@@ -766,16 +766,16 @@ Partial Class prices_exchanges
         Me.huobieths.TabIndex = 5
         Me.huobieths.Text = "00000000"
         '
-        'hubisats
+        'huobisats
         '
-        Me.hubisats.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.hubisats.AutoSize = True
-        Me.hubisats.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.hubisats.Location = New System.Drawing.Point(30, 54)
-        Me.hubisats.Name = "hubisats"
-        Me.hubisats.Size = New System.Drawing.Size(81, 20)
-        Me.hubisats.TabIndex = 4
-        Me.hubisats.Text = "00000000"
+        Me.huobisats.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.huobisats.AutoSize = True
+        Me.huobisats.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.huobisats.Location = New System.Drawing.Point(30, 54)
+        Me.huobisats.Name = "huobisats"
+        Me.huobisats.Size = New System.Drawing.Size(81, 20)
+        Me.huobisats.TabIndex = 4
+        Me.huobisats.Text = "00000000"
         '
         'Label25
         '
@@ -1203,7 +1203,7 @@ Partial Class prices_exchanges
     Friend WithEvents huobivol As Label
     Friend WithEvents huobiusdt As Label
     Friend WithEvents huobieths As Label
-    Friend WithEvents hubisats As Label
+    Friend WithEvents huobisats As Label
     Friend WithEvents Label25 As Label
     Friend WithEvents Label26 As Label
     Friend WithEvents Label27 As Label

@@ -104,7 +104,7 @@ Public Class prices_exchanges
                         hitbtcvol.Text = FormatNumber(volume, 4)
                     Case "huobi"
                         huobieths.Text = FormatNumber(ethprice, 7)
-                        hubisats.Text = FormatNumber(satprice, 8)
+                        huobisats.Text = FormatNumber(satprice, 8)
                         huobiusdt.Text = "$" & FormatNumber(usdprice, 4)
                         huobivol.Text = FormatNumber(volume, 4)
                     Case "sistemkoin"

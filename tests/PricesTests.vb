@@ -14,7 +14,7 @@ Public Class PricesTests
         Assert.Equal("0.0000308", screen.kucoineths.Text)
         Assert.Equal("$0.0123", screen.kucoinusdt.Text)
         Assert.Equal("23.4612", screen.kucoinvol.Text)
-        Dim sats = {screen.cryptopiasats, screen.coinbenesats, screen.hitbtcsats, screen.hubisats,
+        Dim sats = {screen.cryptopiasats, screen.coinbenesats, screen.hitbtcsats, screen.huobisats,
                     screen.sissats, screen.ogresats, screen.liquidsats}
         Assert.Equal({"0.00000156", "0.00000153", "0.00000155", "0.00000152", "0.00000157", "0.00000151", "0.00000158"},
                      sats.Select(Function(label) label.Text))
