@@ -132,8 +132,8 @@ Public Class chartingvb
         newseries.ChartType = DataVisualization.Charting.SeriesChartType.Line
         Try
             Dim pointindex As Integer
-            ' samplecount keeps the loop count (24 samples for today) and the hourly flag after days is
-            ' restored.
+            ' samplecount keeps the loop count (24 samples for today) and the hourly flag after days
+            ' is restored.
             Dim samplecount As Integer = days
             If days = 24 Then
                 days = 1
@@ -171,8 +171,8 @@ Public Class chartingvb
 
                 ' Sample n reads the price of pair n*points-1 (0-based), so points is the stride
                 ' in pairs. Example: 7 days with points 24 and n=2 gives index 95, the price of
-                ' pair 47. The response must hold at least samplecount*points pairs, or the index runs
-                ' past the array and the Catch path plots only the points gathered so far.
+                ' pair 47. The response must hold at least samplecount*points pairs, or the index
+                ' runs past the array and the Catch path plots only the points gathered so far.
                 Dim pricepiece = splitarray2(n * 2 * points - 1)
                 Dim pricetext = pricepiece.Replace(":", "").Replace("""", "").Replace("]", "").Replace("[", "")
 
